@@ -237,7 +237,7 @@ Module md_GUI_Enviornment
                     End If
                 Next
                 If New_Win = False Then
-                    Dim Ind As New frm_PWM47()
+                    Dim Ind As New frm_PWM()
                     Ind.MdiParent = frm_Main
                     Ind.Text = new_frm
                     Ind.Name = id.ToString

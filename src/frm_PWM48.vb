@@ -1,0 +1,4 @@
+Public Class frm_PWM48
+    Inherits System.Windows.Forms.Form
+
+End Class

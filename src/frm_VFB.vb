@@ -1,0 +1,4 @@
+Public Class frm_VFB
+    Inherits System.Windows.Forms.Form
+
+End Class
