@@ -66,7 +66,7 @@ Partial Class frm_Devices
         '
         Me.AcceptButton = Me.btn_OK
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-        Me.ClientSize = New System.Drawing.Size(420, 235)
+        Me.ClientSize = New System.Drawing.Size(420, 250)
         Me.ControlBox = False
         Me.Controls.Add(Me.lbl_Info)
         Me.Controls.Add(Me.lv_Devices)

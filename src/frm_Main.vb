@@ -15,7 +15,7 @@ Public Class frm_Main
         frm_Registers.MdiParent = Me
         frm_Indicators.MdiParent = Me
 
-        Load_Board_47 = {False}
+        Array.Clear(Load_Board_47, 0, Load_Board_47.Length)
 
     End Sub
 

@@ -197,6 +197,8 @@ Module md_Aardvark_ADI
         Dim num As Integer, bytes_out(15) As Byte, bytes_in(15) As Byte, command(15) As Byte, msg_data As Integer, i2c_addrsss As Long, div_value As Single
         Dim ack As Int32, i As Integer, j As Integer, rw_type As String, data_lw As Integer, data_temp1 As Integer, data_temp2 As Integer, REG_Index As Integer
         If Not Scan Then
+            ' The first try of a call is kept for the retries in Communication_Filter.
+            If Attempts = 0 Then Temp_id = id : Temp_reg_pointer = reg_pointer : Temp_rw = rw : Temp_high_bit = high_bit : Temp_low_bit = low_bit : Temp_data = data
             REG_Index = Ext_Add_Conv(reg_pointer, "4G")
             rw_type = Reg(REG_Index, 1) 'Extracting the RO or RW type value from reg table.
             If rw_type = "RW" And rw = "R" Then
@@ -574,14 +576,15 @@ Module md_Aardvark_ADI
 
     Public Sub Communication_Filter(ByVal error_code As Integer, ByVal id As Integer)
         ' Up to five retries follow one failure. Attempts is reset by the next success or on
-        ' giving up. The retry uses the Temp_ values, so the caller must have stored them before
-        ' calling I2C.
+        ' giving up. The retry repeats the first try that I2C kept in the Temp_ values, with a copy
+        ' of its data so that a retry does not shift it again.
         If Attempts > 4 Then
             Attempts = 0
             Communication_Lost(error_code, id)
         Else
             Attempts += 1
-            I2C(Temp_id, Temp_reg_pointer, Temp_rw, Temp_high_bit, Temp_low_bit, Temp_data)
+            Dim retry_data As Integer = Temp_data
+            I2C(Temp_id, Temp_reg_pointer, Temp_rw, Temp_high_bit, Temp_low_bit, retry_data)
         End If
     End Sub
 

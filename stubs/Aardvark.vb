@@ -6,7 +6,9 @@
 '   AARDVARK_DEVICES="22370001:58=47,59=47;22370002:60=48"
 ' Unset, no adapter is found. A device answers the device-ID command 9Ah with its ID byte, keeps
 ' every register written to it, and keeps 512-byte EEPROM pages (B2h..BFh) through D2h (count),
-' D3h (offset) and D4h (erase). An address with no device acknowledges nothing.
+' D3h (offset) and D4h (erase). The trim register FE37h, which Unlock_Test probes, takes a write
+' only while the trim lock D6h was last written 0; a device starts locked. An address with no
+' device acknowledges nothing.
 Namespace TotalPhase
 
     Public Enum AardvarkConfig
@@ -29,6 +31,7 @@ Namespace TotalPhase
         Private _pointer As Integer
         Private _blockCount As Integer
         Private _offset As Integer
+        Private _locked As Boolean = True
 
         Public Sub New(ByVal idByte As Byte)
             Me.IdByte = idByte
@@ -66,7 +69,8 @@ Namespace TotalPhase
                     For k As Integer = payload.Length - 1 To 0 Step -1
                         value = value * 256 + payload(k)
                     Next
-                    Registers(command) = value
+                    If command = &HD6 Then _locked = value <> 0
+                    If command <> &HFE37 OrElse Not _locked Then Registers(command) = value
             End Select
         End Sub
 

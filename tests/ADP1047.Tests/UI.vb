@@ -57,6 +57,24 @@ Public Module UI
         Loop While Now < until
     End Sub
 
+    ''' <summary>
+    ''' Answers every message box the program shows with this result while the returned timer
+    ''' runs, and keeps the texts of their buttons and titles.
+    ''' </summary>
+    Public Function Answer(ByVal result As DialogResult, ByVal texts As List(Of String)) As System.Windows.Forms.Timer
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If box.GetType().Name = "MessageBoxForm" AndAlso box.Visible Then
+                                       texts.Add(String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & box.Text)
+                                       box.DialogResult = result
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
     Public Function Main() As frm_Main
         Return ADP1047.My.MyProject.Forms.frm_Main
     End Function
