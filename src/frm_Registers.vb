@@ -67,7 +67,7 @@ Public Class frm_Registers
 
         ImgSrc = Application.StartupPath + "\Restricted\Registers\Images\" + Reg(regadd, 4) + ".png"
 
-        pctbx_desc.Image = New Bitmap(ImgSrc)
+        pctbx_desc.Image = New Bitmap(ImgSrc.Replace("\", IO.Path.DirectorySeparatorChar))
 
         lbl_CmdName.Text = Reg(regadd, 0)
 

@@ -250,6 +250,8 @@ Module md_Load_Save
 
         'Set new file as the default file
         fname(1) = ""
+        ' The path is compared with backslashes, as a Mono file dialog gives it with slashes.
+        FileName = FileName.Replace("/", "\")
         fname = Split(FileName, "DortaTor Inc\ADP1047-48")
 
         If Dev_Type = "ADP1047" Then
@@ -464,6 +466,8 @@ Module md_Load_Save
         ReDim s_a(0 To 1)
         s_a(1) = ""
 
+        ' The path is compared with backslashes, as a Mono file dialog gives it with slashes.
+        FileName = FileName.Replace("/", "\")
         s_a = Split(FileName, "DortaTor Inc\ADP1047-48")
 
         If Dev_Type = "ADP1047" Then
