@@ -119,7 +119,7 @@ Partial Public Class frm_PWM
     ''' Writes stop at the first Set_Val that fails, so the values after it are not sent. "Go" is
     ''' sent only after all eight writes succeed.
     ''' </summary>
-    Sub Apply_Changes()
+    Overridable Sub Apply_Changes()
         Dim error_check As Boolean
 
         error_check = Not Set_Val("OUTA_R", Me.Name) : If error_check = True Then Exit Sub

@@ -1,10 +1,5 @@
-' Bare stand-ins for frm_PWM and frm_VAC while their own files stay out of the build: their
-' missing members come with the issues "PWM Settings windows" and "VAC, General, Flag and
-' Monitor windows".
-Public Class frm_PWM
-    Inherits System.Windows.Forms.Form
-End Class
-
+' A bare stand-in for frm_VAC while its own file stays out of the build: its missing members come
+' with the issue "VAC, General, Flag and Monitor windows".
 Public Class frm_VAC
     Inherits System.Windows.Forms.Form
 End Class
