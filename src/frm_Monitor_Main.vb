@@ -104,7 +104,11 @@ Public Class frm_Monitor_Main
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-
+        Get_Val("IPV", CInt(Me.Name))
+        Get_Val("IPI", CInt(Me.Name))
+        Get_Val("OPV", CInt(Me.Name))
+        Get_Val("Flags1", CInt(Me.Name))
+        Refresh_Readings()
     End Sub
 
     Private Sub swf_Monitor_FSCommand(ByVal sender As Object, ByVal e As AxShockwaveFlashObjects._IShockwaveFlashEvents_FSCommandEvent) Handles swf_Monitor.FSCommand
