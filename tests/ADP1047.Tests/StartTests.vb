@@ -6,6 +6,15 @@ Public Class StartTests
                    UI.Start()
                    Assert.True(Simulation_Mode)
                    Assert.Equal("ADP1047", Dev_Type)
+                   ' The register list: access, width and the flag that keeps a register out of files.
+                   Assert.Equal("SWITCHFREQ", Reg(Ext_Add_Conv(&HFE1B, "4G"), 0))
+                   Assert.Equal("RO", Reg(&H88, 1))
+                   Assert.Equal("RW", Reg(&H21, 1))
+                   Assert.Equal("S", Reg(&H3, 1))
+                   Assert.Equal(2, Reg(&H21, 2))
+                   Assert.Equal(1, Reg(Ext_Add_Conv(&HFE1B, "4G"), 2))
+                   Assert.Equal(1, Reg(&HD5, 3))
+                   Assert.Equal("FE1B", Reg(Ext_Add_Conv(&HFE1B, "4G"), 4))
                    ' The cache holds Sim-Mode.47r: switching frequency code 15h, VOUT_COMMAND 30Ch.
                    Assert.Equal(&H15, Reg_Value(Ext_Add_Conv(&HFE1B, "4G"), 0))
                    Assert.Equal(&H30C, Reg_Value(&H21, 0))
