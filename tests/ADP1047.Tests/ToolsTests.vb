@@ -104,6 +104,7 @@ Public Class ToolsTests
                    Finally
                        answering.Dispose()
                        IO.File.WriteAllText(nr, old)
+                       IO.File.Delete(Path.Combine(folder, "Mine.47b"))
                    End Try
                    Assert.Equal(2, texts.Count)
                End Sub)
