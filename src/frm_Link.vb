@@ -90,6 +90,10 @@ Public Class frm_Link
     Private Sub cmb_MultiDev_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_MultiDev.SelectedIndexChanged
         Global_ID = cmb_MultiDev.SelectedIndex 'sets userselected ID
     End Sub
+    Private Sub cmb_MultiDev_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_MultiDev.SelectionChangeCommitted
+        ' Only the user's choice opens the device's Setup window: the setup's own selection does not.
+        Open_Window("Setup", cmb_MultiDev.SelectedIndex)
+    End Sub
 
     Private Sub btn_EEPROM_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_EEPROM.Click
         Dim ret_val As Boolean

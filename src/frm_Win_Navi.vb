@@ -13,7 +13,7 @@ Public Class frm_Win_Navi
 
     Private Sub lst_Win_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst_Win.SelectedIndexChanged
         For Each frm As Form In frm_Main.MdiChildren
-            If frm.Text = lst_Win.Text Then frm.Select()
+            If frm.Text = lst_Win.Text Then frm.Activate()
         Next
     End Sub
 

@@ -75,7 +75,7 @@ Module md_GUI_Enviornment
 
     ''' <summary>
     ''' Opens one MDI child per device and function, keyed by window title. If a child with that
-    ''' title is already open, it is selected instead of creating another.
+    ''' title is already open, it is activated instead of creating another.
     ''' </summary>
     Public Sub Open_Window(ByVal window_name As String, ByVal id As Integer)
         Dim New_Win As Boolean = False
@@ -96,10 +96,10 @@ Module md_GUI_Enviornment
                 'make sure the window doesn't already exist
                 For Each frm2 As Form In frm_Main.MdiChildren
                     ' The loop does not stop at the first match. New_Win being True means an
-                    ' existing window was found and selected, not that a new one must be created.
+                    ' existing window was found and activated, not that a new one must be created.
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -131,7 +131,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -159,7 +159,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -183,7 +183,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -207,7 +207,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -233,7 +233,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -260,7 +260,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -284,7 +284,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -308,7 +308,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -332,7 +332,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -356,7 +356,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -380,7 +380,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -404,7 +404,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -428,7 +428,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -452,7 +452,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -476,7 +476,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -500,7 +500,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -524,7 +524,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then
@@ -548,7 +548,7 @@ Module md_GUI_Enviornment
                 For Each frm2 As Form In frm_Main.MdiChildren
                     If frm2.Text = new_frm Then
                         New_Win = True
-                        frm2.Select()
+                        frm2.Activate()
                     End If
                 Next
                 If New_Win = False Then

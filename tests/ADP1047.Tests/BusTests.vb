@@ -23,10 +23,15 @@ Public Class BusTests
                    ' The digits of the unique ID from the eighth on name the device.
                    Assert.Equal(1, Device_Address(1, 3))
                    Assert.Equal(2, Link().cmb_MultiDev.Items.Count)
+                   ' With a choice of device the scan opens no Setup window; the user's choice does.
+                   Assert.Null(UI.Window("h: Setup"))
                    Link().cmb_MultiDev.SelectedIndex = 1
                    Assert.Equal(1, Global_ID)
+                   Assert.Null(UI.Window("h: Setup"))
+                   GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Link().cmb_MultiDev, {EventArgs.Empty})
+                   Assert.Equal("..1-59h: Setup", UI.Window("h: Setup").Text)
+                   Assert.Equal("1", UI.Window("h: Setup").Name)
                    ' The second device's board settings load too.
-                   Open_Window("Setup", 1)
                    Assert.True(Load_Board_47(1))
                End Sub)
     End Sub

@@ -40,6 +40,22 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub Returning_to_a_window_makes_its_device_the_selected_one()
+        UI.Run(Sub()
+                   UI.Start("22370001:58=47,59=47")
+                   Open_Window("Setup", 0)
+                   Open_Window("Setup", 1)
+                   Assert.Equal(1, Selected_ID)
+                   Navigator().lst_Win.SelectedItem = "..1-58h: Setup"
+                   Assert.Equal(0, Selected_ID)
+                   Assert.Equal("..1-58h:", ADP1047.My.MyProject.Forms.frm_Struct_Navi.lbl_Dev.Text)
+                   ' Opening a window that is already open brings it forward the same way.
+                   Open_Window("Setup", 1)
+                   Assert.Equal(1, Selected_ID)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Register_file_saved_edited_and_loaded_changes_the_registers()
         UI.Run(Sub()
                    UI.Start()
