@@ -4,6 +4,8 @@
 ' The setting AARDVARK_DEVICES gives the adapters and their devices, adapters split by ";", each
 ' "uniqueid:addr=idbyte,addr=idbyte" in hex for the address and ID byte, e.g.
 '   AARDVARK_DEVICES="22370001:58=47,59=47;22370002:60=48"
+' After its ID byte a device can be given register values, "@register=value" each in hex, such as
+' the readings a real device measures: "58=47@88=F9E0@FE85=7A". It answers them until written.
 ' Unset, no adapter is found. A device answers the device-ID command 9Ah with its ID byte, keeps
 ' every register written to it, and keeps 512-byte EEPROM pages (B2h..BFh) through D2h (count),
 ' D3h (offset) and D4h (erase). The trim register FE37h, which Unlock_Test probes, takes a write
@@ -130,8 +132,15 @@ Namespace TotalPhase
                 Dim adapter As New AardvarkAdapter(Integer.Parse(parts(0)))
                 If parts.Length > 1 Then
                     For Each dev As String In parts(1).Split(","c)
-                        Dim pair() As String = dev.Split("="c)
-                        If pair.Length = 2 Then adapter.Devices(Convert.ToInt32(pair(0), 16)) = New AardvarkDevice(Convert.ToByte(pair(1), 16))
+                        Dim items() As String = dev.Split("@"c)
+                        Dim pair() As String = items(0).Split("="c)
+                        If pair.Length <> 2 Then Continue For
+                        Dim device As New AardvarkDevice(Convert.ToByte(pair(1), 16))
+                        For k As Integer = 1 To items.Length - 1
+                            Dim preset() As String = items(k).Split("="c)
+                            If preset.Length = 2 Then device.Registers(Convert.ToInt32(preset(0), 16)) = Convert.ToInt32(preset(1), 16)
+                        Next
+                        adapter.Devices(Convert.ToInt32(pair(0), 16)) = device
                     Next
                 End If
                 adapters.Add(adapter)

@@ -56,8 +56,8 @@ Public Class ReadingsTests
     <Fact>
     Public Sub Dashboard_runs_between_Links_Dashboard_and_File_buttons()
         UI.Run(Sub()
-                   UI.Start()
-                   Set_Readings()
+                   ' The device is given its readings by the setting: 240 V in, first fault 1.
+                   UI.Start("22370001:58=47@88=F9E0@FE07=21")
                    Dim dash As frm_DashBoard = ADP1047.My.MyProject.Forms.frm_DashBoard
                    Dim link As frm_Link = ADP1047.My.MyProject.Forms.frm_Link
                    link.btn_Dashboard.PerformClick()
