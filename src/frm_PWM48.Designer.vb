@@ -30,128 +30,128 @@ Partial Class frm_PWM48
         '
         Me.ckbx_Freq_Dith.Location = New System.Drawing.Point(20, 20)
         Me.ckbx_Freq_Dith.Name = "ckbx_Freq_Dith"
-        Me.ckbx_Freq_Dith.Size = New System.Drawing.Size(300, 24)
+        Me.ckbx_Freq_Dith.Size = New System.Drawing.Size(280, 24)
         Me.ckbx_Freq_Dith.TabIndex = 0
         Me.ckbx_Freq_Dith.Text = "Frequency Dither"
         '
         'lbl_Freq_Dith_time
         '
-        Me.lbl_Freq_Dith_time.Location = New System.Drawing.Point(350, 23)
+        Me.lbl_Freq_Dith_time.Location = New System.Drawing.Point(20, 55)
         Me.lbl_Freq_Dith_time.Name = "lbl_Freq_Dith_time"
-        Me.lbl_Freq_Dith_time.Size = New System.Drawing.Size(190, 20)
+        Me.lbl_Freq_Dith_time.Size = New System.Drawing.Size(170, 20)
         Me.lbl_Freq_Dith_time.Text = "Dither Time"
         '
         'txbx_Freq_Dith_time
         '
-        Me.txbx_Freq_Dith_time.Location = New System.Drawing.Point(545, 20)
+        Me.txbx_Freq_Dith_time.Location = New System.Drawing.Point(195, 52)
         Me.txbx_Freq_Dith_time.Name = "txbx_Freq_Dith_time"
         Me.txbx_Freq_Dith_time.Size = New System.Drawing.Size(100, 20)
         Me.txbx_Freq_Dith_time.TabIndex = 1
         '
         'ckbx_Smart_Freq_E
         '
-        Me.ckbx_Smart_Freq_E.Location = New System.Drawing.Point(20, 52)
+        Me.ckbx_Smart_Freq_E.Location = New System.Drawing.Point(20, 84)
         Me.ckbx_Smart_Freq_E.Name = "ckbx_Smart_Freq_E"
-        Me.ckbx_Smart_Freq_E.Size = New System.Drawing.Size(300, 24)
+        Me.ckbx_Smart_Freq_E.Size = New System.Drawing.Size(280, 24)
         Me.ckbx_Smart_Freq_E.TabIndex = 2
         Me.ckbx_Smart_Freq_E.Text = "Smart Frequency"
         '
         'lbl_Smart_Freq_T
         '
-        Me.lbl_Smart_Freq_T.Location = New System.Drawing.Point(350, 55)
+        Me.lbl_Smart_Freq_T.Location = New System.Drawing.Point(20, 119)
         Me.lbl_Smart_Freq_T.Name = "lbl_Smart_Freq_T"
-        Me.lbl_Smart_Freq_T.Size = New System.Drawing.Size(190, 20)
+        Me.lbl_Smart_Freq_T.Size = New System.Drawing.Size(170, 20)
         Me.lbl_Smart_Freq_T.Text = "Smart Frequency Time"
         '
         'txbx_Smart_Freq_T
         '
-        Me.txbx_Smart_Freq_T.Location = New System.Drawing.Point(545, 52)
+        Me.txbx_Smart_Freq_T.Location = New System.Drawing.Point(195, 116)
         Me.txbx_Smart_Freq_T.Name = "txbx_Smart_Freq_T"
         Me.txbx_Smart_Freq_T.Size = New System.Drawing.Size(100, 20)
         Me.txbx_Smart_Freq_T.TabIndex = 3
         '
         'lbl_Min_ON
         '
-        Me.lbl_Min_ON.Location = New System.Drawing.Point(20, 87)
+        Me.lbl_Min_ON.Location = New System.Drawing.Point(20, 151)
         Me.lbl_Min_ON.Name = "lbl_Min_ON"
-        Me.lbl_Min_ON.Size = New System.Drawing.Size(190, 20)
+        Me.lbl_Min_ON.Size = New System.Drawing.Size(170, 20)
         Me.lbl_Min_ON.Text = "Minimum ON"
         '
         'txbx_Min_ON
         '
-        Me.txbx_Min_ON.Location = New System.Drawing.Point(215, 84)
+        Me.txbx_Min_ON.Location = New System.Drawing.Point(195, 148)
         Me.txbx_Min_ON.Name = "txbx_Min_ON"
         Me.txbx_Min_ON.Size = New System.Drawing.Size(100, 20)
         Me.txbx_Min_ON.TabIndex = 4
         '
         'lbl_Min_OFF
         '
-        Me.lbl_Min_OFF.Location = New System.Drawing.Point(350, 87)
+        Me.lbl_Min_OFF.Location = New System.Drawing.Point(20, 183)
         Me.lbl_Min_OFF.Name = "lbl_Min_OFF"
-        Me.lbl_Min_OFF.Size = New System.Drawing.Size(190, 20)
+        Me.lbl_Min_OFF.Size = New System.Drawing.Size(170, 20)
         Me.lbl_Min_OFF.Text = "Minimum OFF"
         '
         'txbx_Min_OFF
         '
-        Me.txbx_Min_OFF.Location = New System.Drawing.Point(545, 84)
+        Me.txbx_Min_OFF.Location = New System.Drawing.Point(195, 180)
         Me.txbx_Min_OFF.Name = "txbx_Min_OFF"
         Me.txbx_Min_OFF.Size = New System.Drawing.Size(100, 20)
         Me.txbx_Min_OFF.TabIndex = 5
         '
         'ckbx_Ibal_Enable
         '
-        Me.ckbx_Ibal_Enable.Location = New System.Drawing.Point(20, 116)
+        Me.ckbx_Ibal_Enable.Location = New System.Drawing.Point(20, 212)
         Me.ckbx_Ibal_Enable.Name = "ckbx_Ibal_Enable"
-        Me.ckbx_Ibal_Enable.Size = New System.Drawing.Size(300, 24)
+        Me.ckbx_Ibal_Enable.Size = New System.Drawing.Size(280, 24)
         Me.ckbx_Ibal_Enable.TabIndex = 6
         Me.ckbx_Ibal_Enable.Text = "Current Balance"
         '
         'lbl_Ibal_Gain
         '
-        Me.lbl_Ibal_Gain.Location = New System.Drawing.Point(350, 119)
+        Me.lbl_Ibal_Gain.Location = New System.Drawing.Point(20, 247)
         Me.lbl_Ibal_Gain.Name = "lbl_Ibal_Gain"
-        Me.lbl_Ibal_Gain.Size = New System.Drawing.Size(190, 20)
+        Me.lbl_Ibal_Gain.Size = New System.Drawing.Size(170, 20)
         Me.lbl_Ibal_Gain.Text = "Current Balance Gain"
         '
         'txbx_Ibal_Gain
         '
-        Me.txbx_Ibal_Gain.Location = New System.Drawing.Point(545, 116)
+        Me.txbx_Ibal_Gain.Location = New System.Drawing.Point(195, 244)
         Me.txbx_Ibal_Gain.Name = "txbx_Ibal_Gain"
         Me.txbx_Ibal_Gain.Size = New System.Drawing.Size(100, 20)
         Me.txbx_Ibal_Gain.TabIndex = 7
         '
         'ckbx_SyncE
         '
-        Me.ckbx_SyncE.Location = New System.Drawing.Point(20, 148)
+        Me.ckbx_SyncE.Location = New System.Drawing.Point(20, 276)
         Me.ckbx_SyncE.Name = "ckbx_SyncE"
-        Me.ckbx_SyncE.Size = New System.Drawing.Size(300, 24)
+        Me.ckbx_SyncE.Size = New System.Drawing.Size(280, 24)
         Me.ckbx_SyncE.TabIndex = 8
         Me.ckbx_SyncE.Text = "Synchronisation"
         '
         'lbl_SyncFreqDiv
         '
-        Me.lbl_SyncFreqDiv.Location = New System.Drawing.Point(350, 151)
+        Me.lbl_SyncFreqDiv.Location = New System.Drawing.Point(20, 311)
         Me.lbl_SyncFreqDiv.Name = "lbl_SyncFreqDiv"
-        Me.lbl_SyncFreqDiv.Size = New System.Drawing.Size(190, 20)
+        Me.lbl_SyncFreqDiv.Size = New System.Drawing.Size(170, 20)
         Me.lbl_SyncFreqDiv.Text = "Sync Frequency Divider"
         '
         'txbx_SyncFreqDiv
         '
-        Me.txbx_SyncFreqDiv.Location = New System.Drawing.Point(545, 148)
+        Me.txbx_SyncFreqDiv.Location = New System.Drawing.Point(195, 308)
         Me.txbx_SyncFreqDiv.Name = "txbx_SyncFreqDiv"
         Me.txbx_SyncFreqDiv.Size = New System.Drawing.Size(100, 20)
         Me.txbx_SyncFreqDiv.TabIndex = 9
         '
         'lbl_SyncDel
         '
-        Me.lbl_SyncDel.Location = New System.Drawing.Point(20, 183)
+        Me.lbl_SyncDel.Location = New System.Drawing.Point(20, 343)
         Me.lbl_SyncDel.Name = "lbl_SyncDel"
-        Me.lbl_SyncDel.Size = New System.Drawing.Size(190, 20)
+        Me.lbl_SyncDel.Size = New System.Drawing.Size(170, 20)
         Me.lbl_SyncDel.Text = "Sync Delay (us)"
         '
         'txbx_SyncDel
         '
-        Me.txbx_SyncDel.Location = New System.Drawing.Point(215, 180)
+        Me.txbx_SyncDel.Location = New System.Drawing.Point(195, 340)
         Me.txbx_SyncDel.Name = "txbx_SyncDel"
         Me.txbx_SyncDel.Size = New System.Drawing.Size(100, 20)
         Me.txbx_SyncDel.TabIndex = 10
@@ -180,6 +180,10 @@ Partial Class frm_PWM48
         Me.TabPage48.Text = "ADP1048"
         Me.TabPage48.UseVisualStyleBackColor = True
         Me.TabControl1.Controls.Add(Me.TabPage48)
+        ' Mono keeps a tab that overflows its row in that row, so this header shows only its start
+        ' there: its tooltip gives the whole of it.
+        Me.TabPage48.ToolTipText = "ADP1048"
+        Me.TabControl1.ShowToolTips = True
         Me.TabPage48.ResumeLayout(False)
         Me.TabPage48.PerformLayout()
         Me.ResumeLayout(False)

@@ -81,6 +81,11 @@ Public Class PwmTests
                    device.Registers(&HFE43) = &H85       ' current balance on, gain 5
                    device.Registers(&HFE4C) = 50         ' sync delay 2 us
                    Dim pwm As frm_PWM48 = OpenPwm()
+                   ' Every field of the ADP1048 tab lies inside its page.
+                   pwm.TabControl1.SelectedTab = pwm.TabPage48
+                   For Each c As Control In pwm.TabPage48.Controls
+                       Assert.True(pwm.TabPage48.ClientRectangle.Contains(c.Bounds), c.Name)
+                   Next
                    Assert.True(pwm.ckbx_Freq_Dith.Checked)
                    Assert.True(pwm.ckbx_SyncE.Checked)
                    Assert.Equal("5", pwm.txbx_Min_ON.Text)
