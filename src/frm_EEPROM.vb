@@ -1,9 +1,13 @@
 Public Class frm_EEPROM
 
+    ''' <summary>True while Display_Data shows the stored page in the text box.</summary>
+    Dim Displaying As Boolean
+
     Private Sub txbx_Input_TextChanged(sender As System.Object, e As System.EventArgs) Handles txbx_Input.TextChanged
-        ' Empty text leaves the stored values as they were, and btn_Reset zeroes them itself.
-        If txbx_Input.Text <> "" Then
-            lbl_char.Text = Str(512 - txbx_Input.TextLength) & " Characters left"
+        ' The box cuts the stored page off at its first zero byte, so only the user's text is stored
+        ' back; emptied text stores an empty page.
+        lbl_char.Text = Str(512 - txbx_Input.TextLength) & " Characters left"
+        If Not Displaying Then
 
             Dim local_string = txbx_Input.Text
             Dim i_ascii As Integer
@@ -71,9 +75,10 @@ Public Class frm_EEPROM
             dummy_lv = lv_dec.Items.Add(i - 1)
             dummy_lv.SubItems.Add(i_ascii)
         Next
-        ' This raises TextChanged, which rewrites EEPROM_GUI_Val from the text and rebuilds the
-        ' list.
+        ' This raises TextChanged, which leaves EEPROM_GUI_Val and the list as they are.
+        Displaying = True
         txbx_Input.Text = my_string
+        Displaying = False
     End Sub
 
 

@@ -798,7 +798,7 @@ Partial Class frm_Flags
         '
         Me.cmb_F80.FormattingEnabled = True
         Me.cmb_F80.Items.AddRange(New Object() {"120 ns", "240 ns", "480 ns", "680 ns"})
-        Me.cmb_F80.Location = New System.Drawing.Point(190, 298)
+        Me.cmb_F80.Location = New System.Drawing.Point(190, 328)
         Me.cmb_F80.Name = "cmb_F80"
         Me.cmb_F80.Size = New System.Drawing.Size(64, 21)
         Me.cmb_F80.TabIndex = 87

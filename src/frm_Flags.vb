@@ -20,9 +20,12 @@ Public Class frm_Flags
             ' is 2.
             Select Case tint_Del
                 Case 6
-                    ' Apply_Changes can stop early on a failed write, but the window still closes
-                    ' after it.
+                    ' Apply_Changes stops early on a failed write and leaves Variable_Change set:
+                    ' the window then stays open with its edits.
                     Apply_Changes()
+                    If Variable_Change Then Exit Sub
+                    frm_Win_Navi.Del_Win(Me.Text)
+                    If frm_Main.ActiveMdiChild.Name <> Me.Name Then Me.Select()
                     Me.Close()
                 Case 7
                     frm_Win_Navi.Del_Win(Me.Text)
@@ -214,10 +217,6 @@ Public Class frm_Flags
         cmb_F91.SelectedIndex = OLP_F(1, Me.Name)
         cmb_F92.SelectedIndex = OLP_F(2, Me.Name)
 
-        cmb_F110.SelectedIndex = OT_DELAY(Me.Name)
-        cmb_F101.SelectedIndex = OT_RES(Me.Name)
-        cmb_F102.SelectedIndex = OT_RETRY(Me.Name)
-
         validity = Get_Val("OT FAULT Response", Me.Name)
         If validity = False Then Exit Sub
 
@@ -226,6 +225,9 @@ Public Class frm_Flags
 
         validity = Get_Val("OT FAULT Delay", Me.Name)
         If validity = False Then Exit Sub
+        cmb_F110.SelectedIndex = OT_DELAY(Me.Name)
+        cmb_F101.SelectedIndex = OT_RES(Me.Name)
+        cmb_F102.SelectedIndex = OT_RETRY(Me.Name)
 
         validity = Get_Val("VDDOV Flag", Me.Name)
         If validity = False Then Exit Sub
@@ -624,7 +626,7 @@ Public Class frm_Flags
         Variable_Change = True
         btn_Apply.BackgroundImage = frm_Main.imlst_Buttons.Images(0)
     End Sub
-    Private Sub ckbx_FlagSD_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ckbx_FlagSD_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbx_F8.CheckedChanged
         Variable_Change = True
         btn_Apply.BackgroundImage = frm_Main.imlst_Buttons.Images(0)
     End Sub

@@ -42,9 +42,9 @@ Public Class frm_Link
         Dim x As Integer
         Dim i As Integer = 0
 
-        ' There are three layouts: no adapter (frame 0), a single device shown as a label, or
-        ' several devices listed in the combo.
-        If No_of_Aardvark > 0 Then
+        ' There are three layouts: no adapter or no device (frame 0), a single device shown as a
+        ' label, or several devices listed in the combo.
+        If No_of_Aardvark > 0 And Num_Dev > 0 Then
             If Num_Dev = 1 Then '  single device
                 swf_Link.GotoFrame(2)
                 lbl_SimMd.Top = 224

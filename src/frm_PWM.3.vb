@@ -111,13 +111,11 @@ Partial Public Class frm_PWM
 
     Private Sub btn_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Apply.Click
         Apply_Changes()
-        Variable_Change = False
-        btn_Apply.BackgroundImage = frm_Main.imlst_Buttons.Images(1)
     End Sub
 
     ''' <summary>
-    ''' Writes stop at the first Set_Val that fails, so the values after it are not sent. "Go" is
-    ''' sent only after all eight writes succeed.
+    ''' Writes stop at the first Set_Val that fails, so the values after it are not sent and the
+    ''' changes stay pending. "Go" is sent only after all eight writes succeed.
     ''' </summary>
     Overridable Sub Apply_Changes()
         Dim error_check As Boolean
@@ -132,6 +130,8 @@ Partial Public Class frm_PWM
         error_check = Not Set_Val("PWMD", Me.Name) : If error_check = True Then Exit Sub
 
         error_check = Not Set_Val("Go", Me.Name) : If error_check = True Then Exit Sub
+        Variable_Change = False
+        btn_Apply.BackgroundImage = frm_Main.imlst_Buttons.Images(1)
     End Sub
 
 

@@ -72,7 +72,9 @@ Partial Public Class frm_PWM
             ' Pending changes are offered first; Cancel keeps the window open.
             Select Case MessageBox.Show("The settings you have changed have not been applied to the GUI, Apply Settings now?", "Warning", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
                 Case DialogResult.Yes
+                    ' A failed write leaves the changes pending and the window open.
                     Apply_Changes()
+                    If Variable_Change Then Exit Sub
                 Case DialogResult.Cancel
                     Exit Sub
             End Select

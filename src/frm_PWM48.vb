@@ -39,21 +39,24 @@ Public Class frm_PWM48
         If Loaded Then Mark_Changed()
     End Sub
 
-    ''' <summary>Writes the PWM settings, then the ADP1048's own.</summary>
+    ''' <summary>
+    ''' Writes the ADP1048's own settings, then the PWM settings, which end with Go and show the
+    ''' changes as applied. The first write that fails stops it, and the changes stay pending.
+    ''' </summary>
     Public Overrides Sub Apply_Changes()
         Dim id As Integer = CInt(Me.Name)
+        Freq_Dith(id) = ckbx_Freq_Dith.Checked : If Not Set_Val("Freq Dith", id) Then Exit Sub
+        Freq_Dith_time(id) = Val(txbx_Freq_Dith_time.Text) : If Not Set_Val("Freq Dith time", id) Then Exit Sub
+        Smart_freq_E(id) = ckbx_Smart_Freq_E.Checked : If Not Set_Val("Smart Freq E", id) Then Exit Sub
+        Smart_freq_T(id) = Val(txbx_Smart_Freq_T.Text) : If Not Set_Val("Smart Freq T", id) Then Exit Sub
+        Min_ON(id) = Val(txbx_Min_ON.Text) : If Not Set_Val("Min ON", id) Then Exit Sub
+        Min_OFF(id) = Val(txbx_Min_OFF.Text) : If Not Set_Val("Min OFF", id) Then Exit Sub
+        Ibal_Enable(id) = ckbx_Ibal_Enable.Checked : If Not Set_Val("Ibal Enable", id) Then Exit Sub
+        Ibal_Gain(id) = Val(txbx_Ibal_Gain.Text) : If Not Set_Val("Ibal Gain", id) Then Exit Sub
+        SyncE(id) = ckbx_SyncE.Checked : If Not Set_Val("SyncE", id) Then Exit Sub
+        SyncFreqDiv(id) = Val(txbx_SyncFreqDiv.Text) : If Not Set_Val("SyncFreqDiv", id) Then Exit Sub
+        SyncDel(id) = Val(txbx_SyncDel.Text) : If Not Set_Val("SyncDel", id) Then Exit Sub
         MyBase.Apply_Changes()
-        Freq_Dith(id) = ckbx_Freq_Dith.Checked : Set_Val("Freq Dith", id)
-        Freq_Dith_time(id) = Val(txbx_Freq_Dith_time.Text) : Set_Val("Freq Dith time", id)
-        Smart_freq_E(id) = ckbx_Smart_Freq_E.Checked : Set_Val("Smart Freq E", id)
-        Smart_freq_T(id) = Val(txbx_Smart_Freq_T.Text) : Set_Val("Smart Freq T", id)
-        Min_ON(id) = Val(txbx_Min_ON.Text) : Set_Val("Min ON", id)
-        Min_OFF(id) = Val(txbx_Min_OFF.Text) : Set_Val("Min OFF", id)
-        Ibal_Enable(id) = ckbx_Ibal_Enable.Checked : Set_Val("Ibal Enable", id)
-        Ibal_Gain(id) = Val(txbx_Ibal_Gain.Text) : Set_Val("Ibal Gain", id)
-        SyncE(id) = ckbx_SyncE.Checked : Set_Val("SyncE", id)
-        SyncFreqDiv(id) = Val(txbx_SyncFreqDiv.Text) : Set_Val("SyncFreqDiv", id)
-        SyncDel(id) = Val(txbx_SyncDel.Text) : Set_Val("SyncDel", id)
     End Sub
 
 End Class

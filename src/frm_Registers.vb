@@ -34,6 +34,7 @@ Public Class frm_Registers
 
         'Set-up Register
         Call frm_Registers_Setup(1)
+        Reg_Selected = 1
 
     End Sub
 

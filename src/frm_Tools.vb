@@ -48,7 +48,7 @@ Public Class frm_Tools
     End Sub
 
     Private Sub btn_DS_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_DS.MouseEnter
-        ToolTip1.SetToolTip(btn_RG, "Open Datasheet for help")
+        ToolTip1.SetToolTip(btn_DS, "Open Datasheet for help")
     End Sub
 
     Private Sub btn_DS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_DS.Click

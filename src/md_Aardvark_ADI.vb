@@ -167,7 +167,7 @@ Module md_Aardvark_ADI
                             Num_Dev += 1
                         End If
                     Next Add_Id
-                    ' Counts adapters, not devices; Close_Aardvark closes that many handle rows.
+                    ' Counts adapters, not devices.
                     b_counter += 1
                 Else
                     aa_close(Device_Address_Temp(c_counter, 0))
@@ -242,7 +242,7 @@ Module md_Aardvark_ADI
             ' with mask 1Ch it is 255 - 28 = 227 (E3h), the bits kept by a read-modify-write.
             temprr = temprr - tempr
             data_lw = data
-            If rw <> "RO" Then
+            If rw <> "R" Then
                 frm_Link.btn_EEPROM.BackgroundImage = frm_Main.imlst_EEPROM.Images(0)
             End If
             Select Case rw_type
@@ -382,8 +382,8 @@ Module md_Aardvark_ADI
             End If
             ' Error handling routine
             If ack < 1 Then
-                Communication_Filter(ack, id)
-                I2C = False
+                ' The retries' result and data stand for this call.
+                I2C = Communication_Filter(ack, id, data)
             Else
                 I2C = True
                 Attempts = 0
@@ -439,10 +439,11 @@ Module md_Aardvark_ADI
                 End If
                 ' Low nibble 2 of page_pointer maps to page index 0, 3 to 1, and so on.
                 byte_number = ((page_pointer) And 15) - 2
-                'loading the variables into the EEPROM value Arrays
+                'loading the variables into the EEPROM value Arrays; in simulation mode nothing was
+                ' read and the arrays keep the page
                 byte_index = 1
                 For i = start_byte To start_byte + byte_transfer_count - 1
-                    EEPROM_GUI_Val(i, byte_number, id) = bytes_in(byte_index)
+                    If Not Simulation_Mode Then EEPROM_GUI_Val(i, byte_number, id) = bytes_in(byte_index)
                     byte_index += 1
                 Next
                 If transfer_sequence > 1 Then
@@ -470,7 +471,7 @@ Module md_Aardvark_ADI
                     End If
                     byte_index = 1
                     For i = start_byte + 255 To start_byte + byte_transfer_count - 1 + 255
-                        EEPROM_GUI_Val(i, byte_number, id) = bytes_in(byte_index)
+                        If Not Simulation_Mode Then EEPROM_GUI_Val(i, byte_number, id) = bytes_in(byte_index)
                         byte_index += 1
                     Next
                     If transfer_sequence = 3 Then
@@ -494,7 +495,7 @@ Module md_Aardvark_ADI
                         End If
                         byte_index = 1
                         For i = start_byte + 510 To start_byte + byte_transfer_count - 1 + 510
-                            EEPROM_GUI_Val(i, byte_number, id) = bytes_in(byte_index)
+                            If Not Simulation_Mode Then EEPROM_GUI_Val(i, byte_number, id) = bytes_in(byte_index)
                             byte_index += 1
                         Next
                     End If
@@ -507,6 +508,8 @@ Module md_Aardvark_ADI
                     ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 2, sequence)
                     ' Busy-waits 50 ms after D4h before any further bus traffic.
                     Delay(50)
+                Else
+                    ack = 1
                 End If
             Case "W"
                 byte_number = ((page_pointer) And 15) - 2
@@ -574,19 +577,19 @@ Module md_Aardvark_ADI
         Next
     End Sub
 
-    Public Sub Communication_Filter(ByVal error_code As Integer, ByVal id As Integer)
+    Public Function Communication_Filter(ByVal error_code As Integer, ByVal id As Integer, Optional ByRef data As Integer = 0) As Boolean
         ' Up to five retries follow one failure. Attempts is reset by the next success or on
-        ' giving up. The retry repeats the first try that I2C kept in the Temp_ values, with a copy
-        ' of its data so that a retry does not shift it again.
+        ' giving up. The retry repeats the first try that I2C kept in the Temp_ values, from a copy
+        ' of its data so that a retry does not shift it again, and hands back its result and data.
         If Attempts > 4 Then
             Attempts = 0
             Communication_Lost(error_code, id)
         Else
             Attempts += 1
-            Dim retry_data As Integer = Temp_data
-            I2C(Temp_id, Temp_reg_pointer, Temp_rw, Temp_high_bit, Temp_low_bit, retry_data)
+            data = Temp_data
+            Communication_Filter = I2C(Temp_id, Temp_reg_pointer, Temp_rw, Temp_high_bit, Temp_low_bit, data)
         End If
-    End Sub
+    End Function
 
     Public Sub Communication_Lost(ByVal error_code As Integer, ByVal id As Integer)
         Dim i As Integer, counter As Integer, ctr As Integer, frm As Form
@@ -641,8 +644,9 @@ Module md_Aardvark_ADI
 
     Public Sub Close_Aardvark()
         Dim i As Long
-            For i = 0 To No_of_Aardvark - 1
-                aa_close(Ardvk_Handle_Ary(i, 0))
+        ' The registered adapters are the scan rows that Add_Devices took (column 10 is -1).
+        For i = 0 To 7
+            If Device_Address_Temp(i, 10) = -1 Then aa_close(Device_Address_Temp(i, 0))
         Next
 
     End Sub

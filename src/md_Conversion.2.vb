@@ -215,8 +215,8 @@ Partial Module md_Conversion
                 IPPeriod_val(id) = ReadVal * 163.84 * 0.001
                 ' Period and frequency come from the same count, so frequency = 1000 / period. A
                 ' count of 122 gives a period of 122 * 163.84 * 0.001 = 19.988 and a frequency of
-                ' 1 / (122 * 163.84e-6) = 50.03. A count of zero makes the divisor zero.
-                IPFreq_Val(id) = 1 / (ReadVal * 163.84 * 0.000001)
+                ' 1 / (122 * 163.84e-6) = 50.03. A count of zero, with no input line, gives 0 Hz.
+                IPFreq_Val(id) = If(ReadVal = 0, 0, 1 / (ReadVal * 163.84 * 0.000001))
             Case "IPI"
                 status = I2C(id, &H89, "R", 15, 11, ReadVal)
                 ' This exponent uses all five bits from 15 to 11, and Compliment is given a width

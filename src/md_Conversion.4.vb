@@ -383,7 +383,7 @@ Partial Friend Module md_Conversion
         ' 160*0.625 is exactly 100%, so 160 shows the plain nominal voltage.
         If reg_val = 160 Then
             tmp_String = Str(Math.Round(100, 1)) & "%.." & Str(Math.Round(OPV_Nom(0, id), 2)) & " V"
-        Else : tmp_String = Str(Math.Round(reg_val * 0.625, 1)) & "%.." & Str(Math.Round(OPV_Nom(0, id) * Str(Math.Round((reg_val * 1.6) / 256, 3)), 2)) & " V"
+        Else : tmp_String = Str(Math.Round(reg_val * 0.625, 1)) & "%.." & Str(Math.Round(OPV_Nom(0, id) * Math.Round((reg_val * 1.6) / 256, 3), 2)) & " V"
         End If
         OVS_Conversion = tmp_String
 
@@ -489,13 +489,13 @@ Partial Friend Module md_Conversion
         End Select
     End Function
     ''' <summary>
-    ''' "G" decodes a two's-complement field of the given width, so with 8 bits, 250 gives -6. Any
-    ''' other type encodes, so -6 gives 250.
+    ''' "G" decodes a two's-complement field of the given width, so with 8 bits, 250 gives -6 and
+    ''' 128 gives -128. Any other type encodes, so -6 gives 250.
     ''' </summary>
     Public Function Compliment(ByVal type As String, ByVal num As Single, ByVal bits As Integer) As Single
         Select Case type
             Case "G"
-                If num > 2 ^ (bits - 1) Then
+                If num >= 2 ^ (bits - 1) Then
                     Compliment = (num - (2 ^ (bits)))
                 Else : Compliment = num
                 End If

@@ -54,6 +54,7 @@ Module md_Load_Save
 
             FileData = FileInput.ReadLine
         End While
+        FileInput.Close()
 
         If Dev_Type = "ADP1047" Then
             Reg_File = Application.StartupPath & "\Restricted\Registers\ADP1047RegList2.bin"
@@ -64,14 +65,16 @@ Module md_Load_Save
         'Read file to array
         j = 0
         FileData = FileInput1.ReadLine
-        ' Exactly 20 lines are read, so the .bin file must hold at least 20 "name,unit" lines.
-        While j <> 20
+        ' Exactly 21 lines are read, one for each Board row, so the .bin file must hold at least 21
+        ' "name,unit" lines.
+        While j <> 21
             s = Split(FileData, ",")
             Board_Name(j, 0) = s(0)
             Board_Name(j, 1) = s(1)
             j = j + 1
             FileData = FileInput1.ReadLine
         End While
+        FileInput1.Close()
 
     End Sub
 
@@ -427,7 +430,9 @@ Module md_Load_Save
 
                     Case Windows.Forms.DialogResult.Cancel
                         ' Cancel ends the whole application.
+                        bw.Close()
                         Application.Exit()
+                        Exit Sub
 
                 End Select
             End If

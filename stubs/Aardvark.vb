@@ -10,7 +10,7 @@
 ' every register written to it, and keeps 512-byte EEPROM pages (B2h..BFh) through D2h (count),
 ' D3h (offset) and D4h (erase). The trim register FE37h, which Unlock_Test probes, takes a write
 ' only while the trim lock D6h was last written 0; a device starts locked. An address with no
-' device acknowledges nothing.
+' device acknowledges nothing, nor does a device for as many transfers as its Naks count.
 Namespace TotalPhase
 
     Public Enum AardvarkConfig
@@ -30,6 +30,8 @@ Namespace TotalPhase
         Public ReadOnly Pages(15)() As Byte
         ''' <summary>The send-byte commands received, oldest first.</summary>
         Public ReadOnly Sent As New List(Of Integer)
+        ''' <summary>The next transfers that the device leaves unacknowledged, as a busy device does.</summary>
+        Public Naks As Integer
         Private _pointer As Integer
         Private _blockCount As Integer
         Private _offset As Integer
@@ -196,6 +198,7 @@ Namespace TotalPhase
         Public Shared Function aa_i2c_write(ByVal aardvark As Integer, ByVal slave_addr As Integer, ByVal flags As AardvarkI2cFlags, ByVal num_bytes As Integer, ByVal data_out As Byte()) As Integer
             Dim dev As AardvarkDevice = Device(aardvark, slave_addr)
             If dev Is Nothing OrElse num_bytes < 1 Then Return 0
+            If dev.Naks > 0 Then dev.Naks -= 1 : Return 0
             Dim command As Integer = data_out(0)
             Dim first As Integer = 1
             If command = &HFE AndAlso num_bytes > 1 Then
@@ -212,6 +215,7 @@ Namespace TotalPhase
         Public Shared Function aa_i2c_read(ByVal aardvark As Integer, ByVal slave_addr As Integer, ByVal flags As AardvarkI2cFlags, ByVal num_bytes As Integer, ByVal data_in As Byte()) As Integer
             Dim dev As AardvarkDevice = Device(aardvark, slave_addr)
             If dev Is Nothing Then Return 0
+            If dev.Naks > 0 Then dev.Naks -= 1 : Return 0
             dev.Read(num_bytes, data_in)
             Return num_bytes
         End Function

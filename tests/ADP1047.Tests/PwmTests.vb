@@ -55,6 +55,24 @@ Public Class PwmTests
     End Sub
 
     <Fact>
+    Public Sub Apply_that_cannot_write_leaves_the_changes_pending()
+        UI.Run(Sub()
+                   UI.Start("22370001:58=47")
+                   UI.Close_Scan_Without_OK()
+                   Open_Window("PWM SR", 0)
+                   Dim pwm As frm_PWM = UI.Window("h: PWM Settings")
+                   pwm.ckbx_DB.Checked = Not pwm.ckbx_DB.Checked
+                   pwm.btn_Apply.PerformClick()
+                   Dim texts As New List(Of String)
+                   Dim answering = UI.Answer(DialogResult.Yes, texts)
+                   pwm.btn_Close.PerformClick()
+                   answering.Dispose()
+                   Assert.Single(texts)
+                   Assert.False(pwm.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Edge_position_and_time_conversions_follow_the_period()
         UI.Run(Sub()
                    UI.Start()

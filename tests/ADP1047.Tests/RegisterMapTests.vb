@@ -64,7 +64,15 @@ Public Class RegisterMapTests
         UI.Run(Sub()
                    UI.Start("22370001:58=47")
                    Dim device = TotalPhase.AardvarkApi.Bus(0).Devices(&H58)
+                   device.Registers(1) = &H80
                    Dim map As frm_Registers = OpenMap()
+                   ' Before a row is chosen, Read reads the register shown, 01h.
+                   map.txbx_DataHex.Text = "0"
+                   Dim texts As New List(Of String)
+                   Dim answering = UI.Answer(DialogResult.No, texts)
+                   map.btn_Read.PerformClick()
+                   answering.Dispose()
+                   Assert.Equal("80", map.txbx_DataHex.Text)
                    Choose(map, "3 h")
                    Assert.Equal("Send", map.btn_WriteSend.Text)
                    map.btn_WriteSend.PerformClick()
@@ -73,6 +81,11 @@ Public Class RegisterMapTests
                    Choose(map, "88 h")
                    Assert.Equal("Read Only", map.lbl_CmdType.Text)
                    Assert.Equal("1234", map.txbx_DataHex.Text)
+                   ' A read that fails once and succeeds on its retry shows what the retry read.
+                   device.Registers(&H88) = &H5678
+                   device.Naks = 2
+                   map.btn_Read.PerformClick()
+                   Assert.Equal("5678", map.txbx_DataHex.Text)
                    map.ckbx_ContRead.Checked = True
                    map.Timer1.Enabled = True
                    device.Registers(&H88) = &H4321
@@ -99,6 +112,33 @@ Public Class RegisterMapTests
                    Assert.StartsWith("Hello", page.txbx_Input.Text)
                    Assert.Equal(CInt(AscW("H"c)), EEPROM_GUI_Val(0, 3, 0))
                    Assert.Equal("72", page.lv_dec.Items(0).SubItems(1).Text)
+                   ' The box stops at a zero byte, but the bytes after it stay and are written back.
+                   Array.Copy(Text.Encoding.ASCII.GetBytes("Hi" & Chr(0) & "There"), device.Pages(5), 8)
+                   page.cmb_Reload.PerformClick()
+                   Assert.Equal("Hi", page.txbx_Input.Text)
+                   Assert.Equal("84", page.lv_dec.Items(3).SubItems(1).Text)
+                   page.cmb_Apply.PerformClick()
+                   Assert.Equal("There", Text.Encoding.ASCII.GetString(device.Pages(5), 3, 5))
+                   ' Text deleted by hand leaves an empty page.
+                   page.txbx_Input.Text = ""
+                   Assert.Equal("0", page.lv_dec.Items(3).SubItems(1).Text)
+                   page.cmb_Apply.PerformClick()
+                   Assert.Equal(0, device.Pages(5)(3))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EEPROM_page_in_simulation_mode_keeps_what_Apply_wrote()
+        UI.Run(Sub()
+                   UI.Start()
+                   Open_Window("EEPROM", 0)
+                   Dim page As frm_EEPROM = UI.Window("h: EEPROM Access")
+                   page.txbx_Input.Text = "Hello"
+                   page.cmb_Apply.PerformClick()
+                   Assert.Equal("Hello", page.txbx_Input.Text)
+                   page.cmb_Reload.PerformClick()
+                   Assert.Equal("Hello", page.txbx_Input.Text)
+                   Assert.True(EEPROM(0, &HB4, "Re", 511, 0))
                End Sub)
     End Sub
 

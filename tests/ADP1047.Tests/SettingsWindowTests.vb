@@ -71,10 +71,52 @@ Public Class SettingsWindowTests
                    Dim flags As frm_Flags = Open(Function(s) s.btn_Flags, "h: Flag Settings")
                    Assert.Equal(2, flags.cmb_F10.SelectedIndex)
                    Assert.Equal(3, flags.cmb_F12.SelectedIndex)
+                   ' The Fast OVP debounce box lies in its own row, clear of the Fast OCP one.
+                   Dim ocp As New Drawing.Rectangle(flags.Panel6.Location + New Drawing.Size(flags.cmb_F70.Location), flags.cmb_F70.Size)
+                   Assert.False(ocp.IntersectsWith(flags.cmb_F80.Bounds))
+                   Assert.True(flags.Panel5.Bounds.Contains(flags.cmb_F80.Bounds))
+                   ' An activation shows the OT fault response, retries and delay just read.
+                   Reg_Value(&H50, 0) = &H9C             ' response 2, retries 3, delay 4
+                   flags.Form_Setup()
+                   Assert.Equal(2, flags.cmb_F101.SelectedIndex)
+                   Assert.Equal(3, flags.cmb_F102.SelectedIndex)
+                   Assert.Equal(4, flags.cmb_F110.SelectedIndex)
                    flags.cmb_F12.SelectedIndex = 1
                    flags.btn_Apply.PerformClick()
                    Assert.Equal(1, (Reg_Value(&H41, 0) >> 3) And 7)
                    Assert.Equal(2, Reg_Value(&H41, 0) And 7)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Flags_window_asks_before_closing_an_edit_and_keeps_it_when_Apply_fails()
+        UI.Run(Sub()
+                   UI.Start("22370001:58=47")
+                   Dim flags As frm_Flags = Open(Function(s) s.btn_Flags, "h: Flag Settings")
+                   Dim title As String = flags.Text
+                   ' The eighth disable box, Fast OVP, is an edit like the others.
+                   flags.ckbx_F8.Checked = Not flags.ckbx_F8.Checked
+                   Dim texts As New List(Of String)
+                   Dim answering = UI.Answer(DialogResult.Cancel, texts)
+                   flags.btn_Close.PerformClick()
+                   answering.Dispose()
+                   Assert.Single(texts)
+                   ' Yes applies, closes and takes the window off the navigator.
+                   answering = UI.Answer(DialogResult.Yes, texts)
+                   flags.btn_Close.PerformClick()
+                   answering.Dispose()
+                   Assert.True(flags.IsDisposed)
+                   Assert.DoesNotContain(title, ADP1047.My.MyProject.Forms.frm_Win_Navi.lst_Win.Items.Cast(Of String)())
+                   ' With no write reaching the device, Yes keeps the window and its edit.
+                   UI.Close_Scan_Without_OK()
+                   Open_Window("Flags", 0)
+                   flags = UI.Window("h: Flag Settings")
+                   flags.ckbx_F8.Checked = Not flags.ckbx_F8.Checked
+                   answering = UI.Answer(DialogResult.Yes, texts)
+                   flags.btn_Close.PerformClick()
+                   answering.Dispose()
+                   Assert.Equal(3, texts.Count)
+                   Assert.False(flags.IsDisposed)
                End Sub)
     End Sub
 

@@ -99,4 +99,14 @@ Public Module UI
         End If
         Pump(Function() Not Scan AndAlso Not Application.OpenForms.OfType(Of frm_Devices)().Any())
     End Sub
+
+    ''' <summary>
+    ''' Starts a scan from Link and closes its window without OK: the device windows are closed and
+    ''' no call reaches the bus until the next scan.
+    ''' </summary>
+    Public Sub Close_Scan_Without_OK()
+        ADP1047.My.MyProject.Forms.frm_Link.btn_Scan.PerformClick()
+        Pump(Function() Application.OpenForms.OfType(Of frm_Devices)().Any(Function(f) f.lv_Devices.Items.Count > 0))
+        Application.OpenForms.OfType(Of frm_Devices)().First().Close()
+    End Sub
 End Module
