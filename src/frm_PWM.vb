@@ -1,4 +1,4 @@
-Imports aardvark_adioem_net.Aardvark
+Imports TotalPhase.AardvarkApi
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frm_PWM
