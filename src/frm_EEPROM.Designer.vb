@@ -30,9 +30,9 @@ Partial Class frm_EEPROM
         Me.lbl_char = New System.Windows.Forms.Label()
         Me.txbx_Input = New System.Windows.Forms.TextBox()
         Me.btn_Reset = New System.Windows.Forms.Button()
-        Me.cmb_Reload = New System.Windows.Forms.Button()
+        Me.btn_Reload = New System.Windows.Forms.Button()
         Me.cmb_Page = New System.Windows.Forms.ComboBox()
-        Me.cmb_Apply = New System.Windows.Forms.Button()
+        Me.btn_Apply = New System.Windows.Forms.Button()
         Me.btn_Close = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
@@ -91,14 +91,14 @@ Partial Class frm_EEPROM
         Me.btn_Reset.Text = "Clear"
         Me.btn_Reset.UseVisualStyleBackColor = True
         '
-        'cmb_Reload
+        'btn_Reload
         '
-        Me.cmb_Reload.Location = New System.Drawing.Point(741, 43)
-        Me.cmb_Reload.Name = "cmb_Reload"
-        Me.cmb_Reload.Size = New System.Drawing.Size(107, 23)
-        Me.cmb_Reload.TabIndex = 85
-        Me.cmb_Reload.Text = "Reload"
-        Me.cmb_Reload.UseVisualStyleBackColor = True
+        Me.btn_Reload.Location = New System.Drawing.Point(741, 43)
+        Me.btn_Reload.Name = "btn_Reload"
+        Me.btn_Reload.Size = New System.Drawing.Size(107, 23)
+        Me.btn_Reload.TabIndex = 85
+        Me.btn_Reload.Text = "Reload"
+        Me.btn_Reload.UseVisualStyleBackColor = True
         '
         'cmb_Page
         '
@@ -110,14 +110,14 @@ Partial Class frm_EEPROM
         Me.cmb_Page.Size = New System.Drawing.Size(76, 21)
         Me.cmb_Page.TabIndex = 84
         '
-        'cmb_Apply
+        'btn_Apply
         '
-        Me.cmb_Apply.Location = New System.Drawing.Point(854, 43)
-        Me.cmb_Apply.Name = "cmb_Apply"
-        Me.cmb_Apply.Size = New System.Drawing.Size(107, 23)
-        Me.cmb_Apply.TabIndex = 83
-        Me.cmb_Apply.Text = "Apply"
-        Me.cmb_Apply.UseVisualStyleBackColor = True
+        Me.btn_Apply.Location = New System.Drawing.Point(854, 43)
+        Me.btn_Apply.Name = "btn_Apply"
+        Me.btn_Apply.Size = New System.Drawing.Size(107, 23)
+        Me.btn_Apply.TabIndex = 83
+        Me.btn_Apply.Text = "Apply"
+        Me.btn_Apply.UseVisualStyleBackColor = True
         '
         'btn_Close
         '
@@ -145,9 +145,9 @@ Partial Class frm_EEPROM
         Me.Controls.Add(Me.lbl_char)
         Me.Controls.Add(Me.txbx_Input)
         Me.Controls.Add(Me.btn_Reset)
-        Me.Controls.Add(Me.cmb_Reload)
+        Me.Controls.Add(Me.btn_Reload)
         Me.Controls.Add(Me.cmb_Page)
-        Me.Controls.Add(Me.cmb_Apply)
+        Me.Controls.Add(Me.btn_Apply)
         Me.Controls.Add(Me.btn_Close)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frm_EEPROM"
@@ -162,8 +162,8 @@ Partial Class frm_EEPROM
     Friend WithEvents lbl_char As System.Windows.Forms.Label
     Friend WithEvents txbx_Input As System.Windows.Forms.TextBox
     Friend WithEvents btn_Reset As System.Windows.Forms.Button
-    Friend WithEvents cmb_Reload As System.Windows.Forms.Button
+    Friend WithEvents btn_Reload As System.Windows.Forms.Button
     Friend WithEvents cmb_Page As System.Windows.Forms.ComboBox
-    Friend WithEvents cmb_Apply As System.Windows.Forms.Button
+    Friend WithEvents btn_Apply As System.Windows.Forms.Button
     Friend WithEvents btn_Close As System.Windows.Forms.Button
 End Class

@@ -626,7 +626,7 @@ Public Class frm_Flags
         Variable_Change = True
         btn_Apply.BackgroundImage = frm_Main.imlst_Buttons.Images(0)
     End Sub
-    Private Sub ckbx_FlagSD_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbx_F8.CheckedChanged
+    Private Sub ckbx_F8_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbx_F8.CheckedChanged
         Variable_Change = True
         btn_Apply.BackgroundImage = frm_Main.imlst_Buttons.Images(0)
     End Sub

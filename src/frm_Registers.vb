@@ -191,11 +191,11 @@ Public Class frm_Registers
     End Sub
 
     Private Sub Get_Data(ByVal regadd As Integer)
-        Dim num_bytes, data_read As Integer
+        Dim high_bit, data_read As Integer
         ' Reg(regadd, 2) holds the register's byte count as text; "2" gives 15 and "1" gives 7.
-        num_bytes = (8 * Reg(regadd, 2)) - 1
+        high_bit = (8 * Reg(regadd, 2)) - 1
 
-        I2C_Flag = I2C(CInt(Me.Name), regadd, "R", num_bytes, 0, data_read)
+        I2C_Flag = I2C(CInt(Me.Name), regadd, "R", high_bit, 0, data_read)
 
         ' The hex box changes only on success. Its TextChanged fills the decimal box, which in
         ' turn sets the bit display.
@@ -356,17 +356,17 @@ Public Class frm_Registers
     End Sub
 
     Private Sub btn_WriteSend_Click(sender As System.Object, e As System.EventArgs) Handles btn_WriteSend.Click
-        Dim length As Integer
+        Dim high_bit As Integer
         Dim Data_2_Send As Integer
 
-        length = (8 * Reg(Reg_Selected, 2)) - 1
+        high_bit = (8 * Reg(Reg_Selected, 2)) - 1
         Data_2_Send = Val(txbx_DataDec.Text)
 
         ' Every type other than RW or WO is sent as "S". An empty decimal box sends 0.
         If Reg(Reg_Selected, 1) = "RW" Or Reg(Reg_Selected, 1) = "WO" Then
-            I2C_Flag = I2C(CInt(Me.Name), Reg_Selected, "W", length, 0, Data_2_Send)
+            I2C_Flag = I2C(CInt(Me.Name), Reg_Selected, "W", high_bit, 0, Data_2_Send)
         Else
-            I2C_Flag = I2C(CInt(Me.Name), Reg_Selected, "S", length, 0, Data_2_Send)
+            I2C_Flag = I2C(CInt(Me.Name), Reg_Selected, "S", high_bit, 0, Data_2_Send)
         End If
 
     End Sub
@@ -375,13 +375,12 @@ Public Class frm_Registers
         Call Open_Window("EEPROM", Global_ID)
     End Sub
 
-    Private Sub panel1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Click
-        ' The handler runs on Click. Giving the scrolling panel focus lets the mouse wheel scroll
-        ' the description image.
+    Private Sub Panel1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Click
+        ' Giving the scrolling panel focus lets the mouse wheel scroll the description image.
         Panel1.Focus()
     End Sub
 
-    Private Sub pctbx_desc_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctbx_desc.Click
+    Private Sub pctbx_desc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctbx_desc.Click
         pctbx_desc.Focus()
     End Sub
 End Class

@@ -24,7 +24,7 @@ Public Class frm_Settings
 
     Protected Settings() As Setting = {}
     ''' <summary>The text each control showed after the last read, to find what was changed.</summary>
-    Private ReadOnly Shown As New Dictionary(Of Control, String)
+    Private ReadOnly Shown_Text As New Dictionary(Of Control, String)
 
     Private Sub frm_Settings_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Get_Values()
@@ -42,7 +42,7 @@ Public Class frm_Settings
             Else
                 s.Control.Text = CStr(s.Read(id))
             End If
-            Shown(s.Control) = s.Control.Text
+            Shown_Text(s.Control) = s.Control.Text
         Next
     End Sub
 
@@ -51,7 +51,7 @@ Public Class frm_Settings
         Dim id As Integer = CInt(Me.Name)
         Dim changed As New List(Of String)
         For Each s As Setting In Settings
-            If s.Control.Text <> Shown(s.Control) Then
+            If s.Control.Text <> Shown_Text(s.Control) Then
                 If TypeOf s.Control Is ComboBox Then
                     s.Write(id, DirectCast(s.Control, ComboBox).SelectedIndex)
                 Else

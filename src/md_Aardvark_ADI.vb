@@ -103,7 +103,7 @@ Module md_Aardvark_ADI
     Public Sub Add_Devices()
         Dim b_counter As Integer, c_counter As Integer, frm As Form
         Dim ADP1047_Name As String, ADP1047_exists As Boolean
-        Dim Reg_Temp_tt(511, 63) As Integer, Aardvarkboard_Temp(20, 63) As Int64
+        Dim Reg_Temp_tt(511, 63) As Integer, Board_Temp_tt(20, 63) As Int64
         Dim Device_Address_Temp_tt(63, 3) As Integer
         Dim i_id(63) As Integer
         ' Snapshots the old tables so each rediscovered device can carry over its cached
@@ -117,7 +117,7 @@ Module md_Aardvark_ADI
                 Reg_Temp_tt(c_counter, b_counter) = Reg_Value(c_counter, b_counter)
             Next
             For c_counter = 0 To 20
-                Aardvarkboard_Temp(c_counter, b_counter) = Board(c_counter, b_counter)
+                Board_Temp_tt(c_counter, b_counter) = Board(c_counter, b_counter)
             Next
         Next
         b_counter = 0
@@ -194,7 +194,7 @@ Module md_Aardvark_ADI
 
     Public Function I2C(ByVal id As Integer, ByVal reg_pointer As Integer, ByVal rw As String, ByVal high_bit As Integer, ByVal low_bit As Integer, ByRef data As Integer) As Boolean
         ' Activating  write and read functions from Aardvark API
-        Dim num As Integer, bytes_out(15) As Byte, bytes_in(15) As Byte, command(15) As Byte, msg_data As Integer, i2c_addrsss As Long, div_value As Single
+        Dim slave_addr As Integer, bytes_out(15) As Byte, bytes_in(15) As Byte, command(15) As Byte, msg_data As Integer, handle As Long, div_value As Single
         Dim ack As Int32, i As Integer, j As Integer, rw_type As String, data_lw As Integer, data_temp1 As Integer, data_temp2 As Integer, REG_Index As Integer
         If Not Scan Then
             ' The first try of a call is kept for the retries in Communication_Filter.
@@ -208,8 +208,8 @@ Module md_Aardvark_ADI
             ' the read-modify-write because no old bit survives. For a 2-byte register this means
             ' low_bit 0 and high_bit 15.
             If (rw_type = "RW") And (low_bit = 0) And high_bit = (Reg(REG_Index, 2) * 8) - 1 Then rw_type = "WO"
-            i2c_addrsss = Device_Address(id, 0) 'Loading the handles
-            num = Device_Address(id, 2)
+            handle = Device_Address(id, 0) 'Loading the handles
+            slave_addr = Device_Address(id, 2)
             j = Reg(REG_Index, 2) 'Loading the byte value
             ' Pointers above 255 are sent as the prefix byte 254 followed by the low byte.
             ' reg_pointer is then rebuilt as low byte + 256 for the spy log, so 0x1A5 stays 0x1A5
@@ -251,8 +251,8 @@ Module md_Aardvark_ADI
                     If Not Simulation_Mode Then
                         ' The register byte(s) are written without a stop, so the read follows as
                         ' a repeated start on the same transaction.
-                        ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_STOP, i, bytes_out)
-                        ack = aa_i2c_read(i2c_addrsss, num, AA_I2C_NO_FLAGS, j, bytes_in)
+                        ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_STOP, i, bytes_out)
+                        ack = aa_i2c_read(handle, slave_addr, AA_I2C_NO_FLAGS, j, bytes_in)
                         data = 0
                         ' Bytes arrive least significant first, so data = b0 + b1*256.
                         For k = 0 To j - 1
@@ -281,8 +281,8 @@ Module md_Aardvark_ADI
                     temprr = temprr - tempr
                     '*********************************************************************************
                     If Not Simulation_Mode Then
-                        ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_STOP, i, bytes_out)
-                        ack = aa_i2c_read(i2c_addrsss, num, AA_I2C_NO_FLAGS, j, bytes_in)
+                        ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_STOP, i, bytes_out)
+                        ack = aa_i2c_read(handle, slave_addr, AA_I2C_NO_FLAGS, j, bytes_in)
                         data_temp1 = 0
                         For k = 0 To j - 1
                             data_temp1 = data_temp1 + ((bytes_in(k)) * (256 ^ k))
@@ -326,7 +326,7 @@ Module md_Aardvark_ADI
                     ' failure it holds the intended value, not the device's.
                     Reg_Value(REG_Index, id) = data
                     If Not Simulation_Mode Then
-                        ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, j, command)
+                        ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, j, command)
                     Else
                         ack = 1
                     End If
@@ -354,14 +354,14 @@ Module md_Aardvark_ADI
                     End If
                     Reg_Value(REG_Index, id) = data
                     If Not Simulation_Mode Then
-                        ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, j, command)
+                        ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, j, command)
                     Else
                         ack = 1
                     End If
                 Case "S"
                     If Not Simulation_Mode Then
                         ' Send-byte form: only bytes_out(0) goes out, with no data.
-                        ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 1, bytes_out)
+                        ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 1, bytes_out)
                     Else
                         ack = 1
                     End If
@@ -393,11 +393,11 @@ Module md_Aardvark_ADI
 
     Public Function EEPROM(ByVal id As Integer, ByVal page_pointer As Integer, ByVal rw As String, ByVal end_byte As Integer, ByVal start_byte As Integer) As Boolean
         Dim bytes_in(512) As Byte, bytes_out(15) As Byte, temp(512) As Byte, sequence(512) As Byte
-        Dim byte_number As Integer, i2c_addrsss As Long, num As Integer, ack As Int32, i As Integer, j As Integer, byte_index As Integer
+        Dim byte_number As Integer, handle As Long, slave_addr As Integer, ack As Int32, i As Integer, j As Integer, byte_index As Integer
         Dim byte_transfer_count As Integer, transfer_sequence As Integer
 
-        i2c_addrsss = Device_Address(id, 0) 'Loading the handles
-        num = Device_Address(id, 2)
+        handle = Device_Address(id, 0) 'Loading the handles
+        slave_addr = Device_Address(id, 2)
         bytes_out(0) = page_pointer
         Select Case rw
             Case "R"
@@ -421,7 +421,7 @@ Module md_Aardvark_ADI
                 sequence(0) = &HD2
                 sequence(1) = CByte(byte_transfer_count)
                 If Not Simulation_Mode Then
-                    ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 2, sequence)
+                    ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 2, sequence)
                 Else
                     ack = 1
                 End If
@@ -429,11 +429,11 @@ Module md_Aardvark_ADI
                 sequence(2) = CByte(((start_byte) And 65280) / 256)
                 sequence(0) = &HD3
                 If Not Simulation_Mode Then
-                    ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 3, sequence)
-                    ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_STOP, 1, bytes_out)
+                    ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 3, sequence)
+                    ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_STOP, 1, bytes_out)
                     ' One extra byte is read because the first returned byte is not stored;
                     ' byte_index starts at 1.
-                    ack = aa_i2c_read(i2c_addrsss, num, AA_I2C_NO_FLAGS, byte_transfer_count + 1, bytes_in)
+                    ack = aa_i2c_read(handle, slave_addr, AA_I2C_NO_FLAGS, byte_transfer_count + 1, bytes_in)
                 Else
                     ack = 1
                 End If
@@ -455,7 +455,7 @@ Module md_Aardvark_ADI
                     sequence(0) = &HD2
                     sequence(1) = CByte(byte_transfer_count)
                     If Not Simulation_Mode Then
-                        ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 2, sequence)
+                        ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 2, sequence)
                     Else
                         ack = 1
                     End If
@@ -463,9 +463,9 @@ Module md_Aardvark_ADI
                     sequence(2) = CByte(((start_byte + 255) And 65280) / 256)
                     sequence(0) = &HD3
                     If Not Simulation_Mode Then
-                        ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 3, sequence)
-                        ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_STOP, 1, bytes_out)
-                        ack = aa_i2c_read(i2c_addrsss, num, AA_I2C_NO_FLAGS, byte_transfer_count + 1, bytes_in)
+                        ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 3, sequence)
+                        ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_STOP, 1, bytes_out)
+                        ack = aa_i2c_read(handle, slave_addr, AA_I2C_NO_FLAGS, byte_transfer_count + 1, bytes_in)
                     Else
                         ack = 1
                     End If
@@ -479,7 +479,7 @@ Module md_Aardvark_ADI
                         sequence(0) = &HD2
                         sequence(1) = CByte(byte_transfer_count)
                         If Not Simulation_Mode Then
-                            ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 2, sequence)
+                            ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 2, sequence)
                         Else
                             ack = 1
                         End If
@@ -487,9 +487,9 @@ Module md_Aardvark_ADI
                         sequence(2) = CByte(((start_byte + 510) And 65280) / 256)
                         sequence(0) = &HD3
                         If Not Simulation_Mode Then
-                            ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 3, sequence)
-                            ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_STOP, 1, bytes_out)
-                            ack = aa_i2c_read(i2c_addrsss, num, AA_I2C_NO_FLAGS, byte_transfer_count + 1, bytes_in)
+                            ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 3, sequence)
+                            ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_STOP, 1, bytes_out)
+                            ack = aa_i2c_read(handle, slave_addr, AA_I2C_NO_FLAGS, byte_transfer_count + 1, bytes_in)
                         Else
                             ack = 1
                         End If
@@ -505,7 +505,7 @@ Module md_Aardvark_ADI
                 If Not Simulation_Mode Then
                     sequence(1) = byte_number + 2
                     sequence(0) = &HD4
-                    ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 2, sequence)
+                    ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 2, sequence)
                     ' Busy-waits 50 ms after D4h before any further bus traffic.
                     Delay(50)
                 Else
@@ -520,7 +520,7 @@ Module md_Aardvark_ADI
                     sequence(1) = 0
                     sequence(2) = 0
                     sequence(0) = &HD3
-                    ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 3, sequence)
+                    ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 3, sequence)
                     sequence(1) = &HFF
                     sequence(0) = page_pointer
                     For j = 0 To (255 - 1)
@@ -528,27 +528,27 @@ Module md_Aardvark_ADI
                         sequence(j + 2) = CType(EEPROM_GUI_Val(j, byte_number, id), Byte)
                     Next
                     ' 257 bytes = page command + count byte (FFh) + 255 data bytes.
-                    ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 256 + 1, sequence)
+                    ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 256 + 1, sequence)
                     sequence(1) = &HFF
                     sequence(2) = 0
                     sequence(0) = &HD3
-                    ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 3, sequence)
+                    ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 3, sequence)
                     sequence(1) = &HFF
                     sequence(0) = page_pointer
                     For j = 0 To (255 - 1)
                         sequence(j + 2) = CType(EEPROM_GUI_Val(j + 255, byte_number, id), Byte)
                     Next
-                    ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 256 + 1, sequence)
+                    ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 256 + 1, sequence)
                     sequence(1) = &HFE
                     sequence(2) = 1
                     sequence(0) = &HD3
-                    ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 3, sequence)
+                    ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 3, sequence)
                     sequence(1) = 2
                     sequence(0) = page_pointer
                     For j = 0 To 1
                         sequence(j + 2) = CType(EEPROM_GUI_Val(j + 510, byte_number, id), Byte)
                     Next
-                    ack = aa_i2c_write(i2c_addrsss, num, AA_I2C_NO_FLAGS, 2 + 2, sequence)
+                    ack = aa_i2c_write(handle, slave_addr, AA_I2C_NO_FLAGS, 2 + 2, sequence)
                 Else
                     ack = 1
                 End If

@@ -578,14 +578,14 @@ Module md_Load_Save
         Dim j As Integer
         Dim s As String
         Dim ByteData As Long
-        Dim EOF As Boolean
+        Dim Writable As Boolean
 
         Dim bw As New System.IO.StreamWriter(FileName)
 
         i = 0
         While i <= 155
-            EOF = Reg(i, 1) = "RW"
-            If EOF = True Then
+            Writable = Reg(i, 1) = "RW"
+            If Writable = True Then
                 Get_Data(i, id)
                 ' The record length follows the value, not Reg(i, 2), so a two-byte register
                 ' holding 255 or less goes out as a one-byte record.
@@ -615,8 +615,8 @@ Module md_Load_Save
         j = 0
         i = 256
         While i <= 405
-            EOF = Reg(i, 1) = "RW"
-            If EOF = True Then
+            Writable = Reg(i, 1) = "RW"
+            If Writable = True Then
                 Get_Data(i, id)
                 If Reg_Value(i, id) > 255 Then
                     'in the case of 16 bit data register

@@ -103,26 +103,26 @@ Public Class RegisterMapTests
                    Dim page As frm_EEPROM = UI.Window("h: EEPROM Access")
                    page.cmb_Page.SelectedIndex = 1                 ' Page 5
                    page.txbx_Input.Text = "Hello"
-                   page.cmb_Apply.PerformClick()
+                   page.btn_Apply.PerformClick()
                    Assert.Equal("Hello", Text.Encoding.ASCII.GetString(device.Pages(5), 0, 5))
                    Assert.Equal(0, device.Pages(5)(5))
                    page.btn_Reset.PerformClick()
                    Assert.Equal(0, EEPROM_GUI_Val(0, 3, 0))
-                   page.cmb_Reload.PerformClick()
+                   page.btn_Reload.PerformClick()
                    Assert.StartsWith("Hello", page.txbx_Input.Text)
                    Assert.Equal(CInt(AscW("H"c)), EEPROM_GUI_Val(0, 3, 0))
                    Assert.Equal("72", page.lv_dec.Items(0).SubItems(1).Text)
                    ' The box stops at a zero byte, but the bytes after it stay and are written back.
                    Array.Copy(Text.Encoding.ASCII.GetBytes("Hi" & Chr(0) & "There"), device.Pages(5), 8)
-                   page.cmb_Reload.PerformClick()
+                   page.btn_Reload.PerformClick()
                    Assert.Equal("Hi", page.txbx_Input.Text)
                    Assert.Equal("84", page.lv_dec.Items(3).SubItems(1).Text)
-                   page.cmb_Apply.PerformClick()
+                   page.btn_Apply.PerformClick()
                    Assert.Equal("There", Text.Encoding.ASCII.GetString(device.Pages(5), 3, 5))
                    ' Text deleted by hand leaves an empty page.
                    page.txbx_Input.Text = ""
                    Assert.Equal("0", page.lv_dec.Items(3).SubItems(1).Text)
-                   page.cmb_Apply.PerformClick()
+                   page.btn_Apply.PerformClick()
                    Assert.Equal(0, device.Pages(5)(3))
                End Sub)
     End Sub
@@ -134,9 +134,9 @@ Public Class RegisterMapTests
                    Open_Window("EEPROM", 0)
                    Dim page As frm_EEPROM = UI.Window("h: EEPROM Access")
                    page.txbx_Input.Text = "Hello"
-                   page.cmb_Apply.PerformClick()
+                   page.btn_Apply.PerformClick()
                    Assert.Equal("Hello", page.txbx_Input.Text)
-                   page.cmb_Reload.PerformClick()
+                   page.btn_Reload.PerformClick()
                    Assert.Equal("Hello", page.txbx_Input.Text)
                    Assert.True(EEPROM(0, &HB4, "Re", 511, 0))
                End Sub)
