@@ -13,7 +13,6 @@ Public Class frm_EEPROM
             Dim i_ascii As Integer
             Dim dummy_lv As ListViewItem
             lv_dec.Items.Clear()
-            Dim my_string As String = ""
             For i As Integer = 1 To 512
                 ' Positions past the text store 0, so all 512 bytes are rewritten and shorter text
                 ' clears the rest of the page.

@@ -8,18 +8,14 @@ Public Class frm_Flags
     ''' </summary>
     Dim Variable_Change As Boolean
     Private Sub btn_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Close.Click
-        Dim tint_Del As Integer
         ' With no pending edits the window closes without asking.
         If Variable_Change = False Then
             frm_Win_Navi.Del_Win(Me.Text)
             If frm_Main.ActiveMdiChild.Name <> Me.Name Then Me.Select()
             Me.Close()
         Else
-            tint_Del = MessageBox.Show("The settings you have changed have not been applied to the GUI, Apply Settings now?", "Warning", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
-            ' MessageBox.Show returns a DialogResult; as an Integer, Yes is 6, No is 7 and Cancel
-            ' is 2.
-            Select Case tint_Del
-                Case 6
+            Select Case MessageBox.Show("The settings you have changed have not been applied to the GUI, Apply Settings now?", "Warning", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+                Case DialogResult.Yes
                     ' Apply_Changes stops early on a failed write and leaves Variable_Change set:
                     ' the window then stays open with its edits.
                     Apply_Changes()
@@ -27,12 +23,12 @@ Public Class frm_Flags
                     frm_Win_Navi.Del_Win(Me.Text)
                     If frm_Main.ActiveMdiChild.Name <> Me.Name Then Me.Select()
                     Me.Close()
-                Case 7
+                Case DialogResult.No
                     frm_Win_Navi.Del_Win(Me.Text)
                     If frm_Main.ActiveMdiChild.Name <> Me.Name Then Me.Select()
                     Me.Close()
                 ' Cancel leaves the window open with its edits intact.
-                Case 2
+                Case DialogResult.Cancel
                     Exit Sub
             End Select
         End If

@@ -131,7 +131,6 @@ Public Class frm_General
 
     'This Triggers when ever the SWF File calls the GetURL macro          
     Private Sub swf_General_FSCommand(ByVal sender As Object, ByVal e As AxShockwaveFlashObjects._IShockwaveFlashEvents_FSCommandEvent) Handles swf_General.FSCommand
-        Dim Response As Boolean
         ' Each value command writes e.args into the shared array first and then sends it to the
         ' device, so the array holds the new value even if Set_Val fails. CInt throws if args is
         ' not numeric text.
@@ -146,76 +145,76 @@ Public Class frm_General
             Case Is = "PG0"
                 PGOOD_IP(0, CInt(Me.Name)) = CInt(e.args)
                 ' One input bit changed, but the whole PGOOD IP setting for the device is written.
-                Response = Set_Val("PGOOD IP", CInt(Me.Name))
+                Set_Val("PGOOD IP", CInt(Me.Name))
             Case Is = "PG1"
                 PGOOD_IP(1, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("PGOOD IP", CInt(Me.Name))
+                Set_Val("PGOOD IP", CInt(Me.Name))
             Case Is = "PG2"
                 PGOOD_IP(2, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("PGOOD IP", CInt(Me.Name))
+                Set_Val("PGOOD IP", CInt(Me.Name))
             Case Is = "PG3"
                 PGOOD_IP(3, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("PGOOD IP", CInt(Me.Name))
+                Set_Val("PGOOD IP", CInt(Me.Name))
             Case Is = "PG4"
                 PGOOD_IP(4, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("PGOOD IP", CInt(Me.Name))
+                Set_Val("PGOOD IP", CInt(Me.Name))
             Case Is = "PG5"
                 PGOOD_IP(5, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("PGOOD IP", CInt(Me.Name))
+                Set_Val("PGOOD IP", CInt(Me.Name))
             Case Is = "PG6"
                 PGOOD_IP(6, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("PGOOD IP", CInt(Me.Name))
+                Set_Val("PGOOD IP", CInt(Me.Name))
             Case Is = "PG7"
                 PGOOD_IP(7, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("PGOOD IP", CInt(Me.Name))
+                Set_Val("PGOOD IP", CInt(Me.Name))
             Case Is = "AC0"
                 ACOK_IP(0, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("ACOK IP", CInt(Me.Name))
+                Set_Val("ACOK IP", CInt(Me.Name))
             Case Is = "AC1"
                 ACOK_IP(1, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("ACOK IP", CInt(Me.Name))
+                Set_Val("ACOK IP", CInt(Me.Name))
             Case Is = "AC2"
                 ACOK_IP(2, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("ACOK IP", CInt(Me.Name))
+                Set_Val("ACOK IP", CInt(Me.Name))
             Case Is = "AC3"
                 ACOK_IP(3, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("ACOK IP", CInt(Me.Name))
+                Set_Val("ACOK IP", CInt(Me.Name))
             Case Is = "AC4"
                 ACOK_IP(4, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("ACOK IP", CInt(Me.Name))
+                Set_Val("ACOK IP", CInt(Me.Name))
             Case Is = "AC5"
                 ACOK_IP(5, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("ACOK IP", CInt(Me.Name))
+                Set_Val("ACOK IP", CInt(Me.Name))
             Case Is = "AC6"
                 ACOK_IP(6, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("ACOK IP", CInt(Me.Name))
+                Set_Val("ACOK IP", CInt(Me.Name))
             Case Is = "AC7"
                 ACOK_IP(7, CInt(Me.Name)) = CInt(e.args)
-                Response = Set_Val("ACOK IP", CInt(Me.Name))
+                Set_Val("ACOK IP", CInt(Me.Name))
             Case Is = "PGD"
                 PGOOD_Deb(CInt(Name)) = CInt(e.args)
-                Response = Set_Val("PGOOD Deb", CInt(Name))
+                Set_Val("PGOOD Deb", CInt(Name))
             Case Is = "ACD"
                 ACOK_Deb(CInt(Name)) = CInt(e.args)
-                Response = Set_Val("ACOK Deb", CInt(Name))
+                Set_Val("ACOK Deb", CInt(Name))
             Case Is = "PSOND"
                 PSON_Del(CInt(Name)) = CInt(e.args)
-                Response = Set_Val("PSON Del", CInt(Name))
+                Set_Val("PSON Del", CInt(Name))
             Case Is = "PSOFFD"
                 PSOFF_Del(CInt(Name)) = CInt(e.args)
-                Response = Set_Val("PSOFF Del", CInt(Name))
+                Set_Val("PSOFF Del", CInt(Name))
             Case Is = "RUR"
                 RUR(CInt(Name)) = CInt(e.args)
-                Response = Set_Val("RUR", CInt(Name))
+                Set_Val("RUR", CInt(Name))
             Case Is = "S_H"
                 PSON_Pol(CInt(Name)) = CInt(e.args)
-                Response = Set_Val("PSON Pol", CInt(Name))
+                Set_Val("PSON Pol", CInt(Name))
             Case Is = "S_S"
                 PSON_SWS(CInt(Name)) = CInt(e.args)
-                Response = Set_Val("PSON SWS", CInt(Name))
+                Set_Val("PSON SWS", CInt(Name))
             Case Is = "Type"
                 PSON_Type(CInt(Name)) = CInt(e.args)
-                Response = Set_Val("PSON Type", CInt(Name))
+                Set_Val("PSON Type", CInt(Name))
         End Select
     End Sub
 

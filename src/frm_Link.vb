@@ -40,7 +40,6 @@ Public Class frm_Link
     End Sub
     Public Sub frm_Link_Setup()
         Dim x As Integer
-        Dim i As Integer = 0
 
         ' There are three layouts: no adapter or no device (frame 0), a single device shown as a
         ' label, or several devices listed in the combo.
@@ -61,8 +60,7 @@ Public Class frm_Link
                 cmb_MultiDev.Top = 19
                 cmb_MultiDev.Items.Clear()
                 For x = 0 To Num_Dev - 1
-                    cmb_MultiDev.Items.Insert(i, ".." & Str(Device_Address(x, 3)) & " -" & Hex(Device_Address(x, 2)) & " h")
-                    i = i + 1
+                    cmb_MultiDev.Items.Insert(x, ".." & Str(Device_Address(x, 3)) & " -" & Hex(Device_Address(x, 2)) & " h")
                 Next
                 cmb_MultiDev.Text = cmb_MultiDev.Items(0)
             End If
@@ -96,13 +94,12 @@ Public Class frm_Link
     End Sub
 
     Private Sub btn_EEPROM_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_EEPROM.Click
-        Dim ret_val As Boolean
         ' The EEPROM is unlocked before the update and locked again after it. Delay(50) runs
         ' between the update and the relock.
-        ret_val = Set_Val("Unlock EEPROM", Selected_ID) ' unlock
-        ret_val = Set_Val("Update EEPROM", Selected_ID) ' write update eeprom
+        Set_Val("Unlock EEPROM", Selected_ID) ' unlock
+        Set_Val("Update EEPROM", Selected_ID) ' write update eeprom
         Delay(50)
-        ret_val = Set_Val("Lock EEPROM", Selected_ID) 'lock
+        Set_Val("Lock EEPROM", Selected_ID) 'lock
         Save_Board_EEPROM(Global_ID)
         btn_EEPROM.BackgroundImage = frm_Main.imlst_EEPROM.Images(1)
     End Sub

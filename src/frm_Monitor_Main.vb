@@ -30,15 +30,13 @@ Public Class frm_Monitor_Main
     End Sub
 
     Public Sub Form_Setup()
-        Dim idx, i As Integer
+        Dim idx As Integer
         Get_Val("ILIM Sense", CInt(Me.Name))
         swf_Monitor.SetVariable("_root.RIL_frm.cmb_ILIM.selectedIndex", CStr(ILIM_Sense(CInt(Me.Name))))
 
         If Dev_Type = "ADP1048" Then Get_Val("Topo", CInt(Me.Name))
 
         For idx = 0 To 20
-
-            i = CInt(Board_Conversion("Dis", idx, Board(idx, CInt(Me.Name))))
 
             If Dev_Type = "ADP1047" Then
                 Select Case idx

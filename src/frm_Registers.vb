@@ -63,7 +63,7 @@ Public Class frm_Registers
 
     Private Sub frm_Registers_Setup(ByVal regadd As Integer)
         Dim ImgSrc As String
-        Dim ofst, y As Integer
+        Dim y As Integer
         Dim x As Integer
 
         ImgSrc = Application.StartupPath + "\Restricted\Registers\Images\" + Reg(regadd, 4) + ".png"
@@ -293,7 +293,6 @@ Public Class frm_Registers
     End Sub
 
     Public Function Hex_Data_Field_Valid(ByRef field_val As String) As Boolean
-        Dim cur_input(4) As String
         Dim valid_table(22) As String
         valid_table(0) = "0"
         valid_table(1) = "1"
@@ -323,7 +322,6 @@ Public Class frm_Registers
         ' An empty string returns True, so callers must check for empty text first. Only 0-9, A-F
         ' and a-f are accepted.
         For n As Integer = 0 To field_val.Length - 1
-            If n <= cur_input.GetUpperBound(0) Then cur_input(n) = field_val.Substring(n, 1)
             val_check = False
             For q As Integer = 0 To 21
                 If field_val.Substring(n, 1) = valid_table(q) Then

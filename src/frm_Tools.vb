@@ -150,21 +150,18 @@ Public Class frm_Tools
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim bStatus As Boolean
-        bStatus = Set_Val("Test Mode", Selected_ID)
+        Set_Val("Test Mode", Selected_ID)
 
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        Dim bStatus As Boolean
-        bStatus = Set_Val("Test Mode2", Selected_ID)
+        Set_Val("Test Mode2", Selected_ID)
 
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim bStatus As Boolean
-        bStatus = Set_Val("Test Mode3", Selected_ID)
+        Set_Val("Test Mode3", Selected_ID)
     End Sub
 
     Private Sub btn_EEPROM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_EEPROM.Click

@@ -194,8 +194,8 @@ Module md_Aardvark_ADI
 
     Public Function I2C(ByVal id As Integer, ByVal reg_pointer As Integer, ByVal rw As String, ByVal high_bit As Integer, ByVal low_bit As Integer, ByRef data As Integer) As Boolean
         ' Activating  write and read functions from Aardvark API
-        Dim slave_addr As Integer, bytes_out(15) As Byte, bytes_in(15) As Byte, command(15) As Byte, msg_data As Integer, handle As Long, div_value As Single
-        Dim ack As Int32, i As Integer, j As Integer, rw_type As String, data_lw As Integer, data_temp1 As Integer, data_temp2 As Integer, REG_Index As Integer
+        Dim slave_addr As Integer, bytes_out(15) As Byte, bytes_in(15) As Byte, command(15) As Byte, handle As Long
+        Dim ack As Int32, i As Integer, j As Integer, rw_type As String, data_lw As Integer, data_temp1 As Integer, REG_Index As Integer
         If Not Scan Then
             ' The first try of a call is kept for the retries in Communication_Filter.
             If Attempts = 0 Then Temp_id = id : Temp_reg_pointer = reg_pointer : Temp_rw = rw : Temp_high_bit = high_bit : Temp_low_bit = low_bit : Temp_data = data
@@ -593,7 +593,7 @@ Module md_Aardvark_ADI
 
     Public Sub Communication_Lost(ByVal error_code As Integer, ByVal id As Integer)
         Dim i As Integer, counter As Integer, ctr As Integer, frm As Form
-        Dim res As DialogResult, adp_list_row(7) As Integer
+        Dim adp_list_row(7) As Integer
         Dim adp_list As String = ""
         counter = 0
         ' Setting Scan makes every later I2C call return False without touching the bus, until a

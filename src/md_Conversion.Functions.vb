@@ -4,7 +4,6 @@ Partial Friend Module md_Conversion
     '**************************************************************************************************************
     Public Function Ext_Add_Conv(ByVal add As Integer, ByVal type As String) As String
         'Extend by adding 1 (log to linear conversion)
-        Dim Temp_add As Integer
 
         Select Case type
             Case "4G"
@@ -95,11 +94,8 @@ Partial Friend Module md_Conversion
     Public Function Reg_2_Gain(ByVal reg As Integer, ByVal id As Integer, ByVal type As Integer) As Single
         'Type: 0-Kfcomp, 1-Kfcomps, 2-Kfcompfa, 3-Kfcompfe, 4-Kfilta, 5-Kfilte. 
 
-        Dim fsw As Single           'CLK freq
         Dim filter_center As Single 'Filter mid band freq
         Dim Fv As Integer           'Filter freq value
-        Dim reg_ampU As Single      'Fast pole offset
-        Dim reg_ampL As Single      'Fast zero offset
 
         Select Case type
             Case 0
@@ -130,11 +126,8 @@ Partial Friend Module md_Conversion
     Public Function Gain_2_Reg(ByVal reg As Integer, ByVal id As Integer, ByVal type As Integer) As Single
         'Type: 0-Kfcomp, 1-Kfcomps, 2-Kfcompfa, 3-Kfcompfe, 4-Kfilta, 5-Kfilte. 
 
-        Dim fsw As Single           'CLK freq
         Dim filter_center As Single 'Filter mid band freq
         Dim Fv As Integer           'Filter freq value
-        Dim reg_ampU As Single      'Fast pole offset
-        Dim reg_ampL As Single      'Fast zero offset
 
         Select Case type
             Case 0
@@ -276,7 +269,6 @@ Partial Friend Module md_Conversion
     Public Function Reg_2_Freq(ByVal reg As Integer, ByVal id As Integer, ByVal type As Integer) As Single
         'Type: 0-Kfcomps, 1-Kfilts, 2-Kfcompfa 3-Kfcompfe, 4-Kfilta, 5-Kfilte. 
         Dim filter_center As Single 'Filter mid band freq
-        Dim Fv As Integer           'Filter freq value
 
         Select Case type
             Case 0

@@ -281,12 +281,12 @@ Partial Module md_Conversion
                     ' For i = 0 to 3 this addresses &HFE0D, &HFE0F, &HFE11 and &HFE13, the same
                     ' low registers read by OUTA_R, OUTA_F, OUTB_R and OUTB_F. ModE and ModS
                     ' therefore follow that order: ModE takes bit 1 and ModS takes bit 0.
-                    status = I2C(id, CInt(&HFE0D + i * 2), "R", 1, 1, ReadVal)
+                    status = I2C(id, &HFE0D + i * 2, "R", 1, 1, ReadVal)
                     ModE(i, id) = IIf(ReadVal = 1, True, False)
                 Next
             Case "ModS"
                 For i = 0 To 3
-                    status = I2C(id, CInt(&HFE0D + i * 2), "R", 0, 0, ReadVal)
+                    status = I2C(id, &HFE0D + i * 2, "R", 0, 0, ReadVal)
                     ModS(i, id) = IIf(ReadVal = 1, True, False)
                 Next
             Case "PWMD"

@@ -64,12 +64,10 @@ Module md_GUI_Enviornment
     ''' </summary>
     Public Sub Label_Refresh(ByVal Name As String)
         Dim pos As Integer
-        Dim MyStr As String
-        MyStr = Name
-        pos = InStr(MyStr, ":")
+        pos = InStr(Name, ":")
         ' Left with a length of pos keeps the colon itself in lbl_Dev.
-        frm_Struct_Navi.lbl_Dev.Text = Left(MyStr, pos)
-        frm_Struct_Navi.lbl_WinName.Text = Mid(MyStr, pos + 1)
+        frm_Struct_Navi.lbl_Dev.Text = Left(Name, pos)
+        frm_Struct_Navi.lbl_WinName.Text = Mid(Name, pos + 1)
 
     End Sub
 
