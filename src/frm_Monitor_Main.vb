@@ -36,7 +36,7 @@ Public Class frm_Monitor_Main
 
         If Dev_Type = "ADP1048" Then Get_Val("Topo", CInt(Me.Name))
 
-        For idx = 0 To 20
+        For idx = 0 To Max_Board_Val
 
             If Dev_Type = "ADP1047" Then
                 Select Case idx

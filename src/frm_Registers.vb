@@ -24,7 +24,7 @@ Public Class frm_Registers
         lv_Reg.Items.Clear()
 
         ' Populate the ListView from the register array.
-        For n As Integer = 0 To 511
+        For n As Integer = 0 To Max_Reg_Val
             ' Rows whose name is empty are left out of the list.
             If Reg(n, 0) <> "" Then
                 Dim li As ListViewItem = lv_Reg.Items.Add(Ext_Add_Conv(n, "IC"))

@@ -103,7 +103,7 @@ Module md_Aardvark_ADI
     Public Sub Add_Devices()
         Dim b_counter As Integer, c_counter As Integer, frm As Form
         Dim ADP1047_Name As String, ADP1047_exists As Boolean
-        Dim Reg_Temp_tt(511, 63) As Integer, Board_Temp_tt(20, 63) As Int64
+        Dim Reg_Temp_tt(Max_Reg_Val, 63) As Integer, Board_Temp_tt(Max_Board_Val, 63) As Int64
         Dim Device_Address_Temp_tt(63, 3) As Integer
         Dim i_id(63) As Integer
         ' Snapshots the old tables so each rediscovered device can carry over its cached
@@ -113,10 +113,10 @@ Module md_Aardvark_ADI
                 Device_Address_Temp_tt(b_counter, c_counter) = Device_Address(b_counter, c_counter)
             Next
             'Loop to move Values to temp arrays.
-            For c_counter = 0 To 511
+            For c_counter = 0 To Max_Reg_Val
                 Reg_Temp_tt(c_counter, b_counter) = Reg_Value(c_counter, b_counter)
             Next
-            For c_counter = 0 To 20
+            For c_counter = 0 To Max_Board_Val
                 Board_Temp_tt(c_counter, b_counter) = Board(c_counter, b_counter)
             Next
         Next
@@ -146,7 +146,7 @@ Module md_Aardvark_ADI
                                 ' then moved to the new index.
                                 If (Device_Address(Num_Dev, 1) = Device_Address_Temp_tt(cb, 1)) And (Device_Address(Num_Dev, 2) = Device_Address_Temp_tt(cb, 2)) Then
                                     i_id(Num_Dev) = cb
-                                    For ctr_b As Integer = 0 To 511
+                                    For ctr_b As Integer = 0 To Max_Reg_Val
                                         Reg_Value(ctr_b, Num_Dev) = Reg_Temp_tt(ctr_b, cb)
                                     Next
                                     For Each frm In frm_Main.MdiChildren
@@ -569,10 +569,10 @@ Module md_Aardvark_ADI
     ''' </summary>
     Public Sub Clear_Dev_Arrays(ByVal id As Integer)
         Dim ctr As Integer
-        For ctr = 0 To 511
+        For ctr = 0 To Max_Reg_Val
             Reg_Value(ctr, id) = 0
         Next
-        For ctr = 0 To 20
+        For ctr = 0 To Max_Board_Val
             Board(ctr, id) = 0
         Next
     End Sub

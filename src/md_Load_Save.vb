@@ -67,7 +67,7 @@ Module md_Load_Save
         FileData = FileInput1.ReadLine
         ' Exactly 21 lines are read, one for each Board row, so the .bin file must hold at least 21
         ' "name,unit" lines.
-        While j <> 21
+        While j <= Max_Board_Val
             s = Split(FileData, ",")
             Board_Name(j, 0) = s(0)
             Board_Name(j, 1) = s(1)
@@ -84,7 +84,7 @@ Module md_Load_Save
 
         Dim bw As New System.IO.StreamWriter(FileName)
 
-        For i = 0 To 511
+        For i = 0 To Max_Reg_Val
             ' Only read-write registers with column 3 equal to 0 are read back and saved.
             If Reg(i, 1) = "RW" And Reg(i, 3) = 0 Then
                 Get_Data(i, id)
@@ -243,7 +243,7 @@ Module md_Load_Save
         Dim bw As New System.IO.StreamWriter(FileName)
         Dim fname(0 To 1) As String
 
-        For i = 0 To 20
+        For i = 0 To Max_Board_Val
             reg_val = Board_Conversion("Dis", i, Board(i, id))
             ' Writes "name = value unit" lines, the form Load_Board parses.
             bw.WriteLine(Board_Name(i, 0) & " = " & reg_val & " " & Board_Name(i, 1))
@@ -298,7 +298,7 @@ Module md_Load_Save
         If EEPROM_GUI_Val(0, 0, id) = 1 And EEPROM_GUI_Val(1, 0, id) = 2 And EEPROM_GUI_Val(2, 0, id) = 3 Then
             'EEPROM DATA IS VALID
             i = 0
-            While i <= 20
+            While i <= Max_Board_Val
                 ' Each board value takes three bytes after the tag: mantissa, exponent, then the
                 ' third field. Entry 20 sits at 63 to 65.
                 Mant = EEPROM_GUI_Val((i + 1) * 3, 0, id)
@@ -335,7 +335,7 @@ Module md_Load_Save
         EEPROM_GUI_Val(1, 0, id) = 2
         EEPROM_GUI_Val(2, 0, id) = 3
         i = 0
-        While i <= 20
+        While i <= Max_Board_Val
             Mant_Exp("ME", Board(i, id), Exp, Mant, temp)
             EEPROM_GUI_Val((i + 1) * 3, 0, id) = Mant
             EEPROM_GUI_Val((i + 1) * 3 + 1, 0, id) = Exp
@@ -531,7 +531,7 @@ Module md_Load_Save
         Select Case type
             Case "Write"
                 i = 0
-                While i <= 511
+                While i <= Max_Reg_Val
                     'Only covert if register is initiated
                     If Reg(i, 0) <> "" And Reg(i, 3) = 0 Then
                         Write = Reg(i, 1) = "RW" Or Reg(i, 1) = "WO"
@@ -544,7 +544,7 @@ Module md_Load_Save
 
             Case "Read"
                 i = 0
-                While i <= 511
+                While i <= Max_Reg_Val
                     'Only covert if register is initiated
                     If Reg(i, 0) <> "" And Reg(i, 3) = 0 Then
                         Read = Reg(i, 1) = "RW" Or Reg(i, 1) = "WO"
@@ -561,7 +561,7 @@ Module md_Load_Save
         i = 0
         ' Runs for every type, so after "Read" or "Write" each writable register is written once
         ' more from Reg_Value.
-        While i <= 511
+        While i <= Max_Reg_Val
             'Only covert if register is initiated
             If Reg(i, 0) <> "" And Reg(i, 3) = 0 Then
                 Write = Reg(i, 1) = "RW" Or Reg(i, 1) = "WO"
