@@ -6,7 +6,7 @@ Imports System.Windows.Forms
 Module md_Aardvark_ADI
     Public Sub Find_Devices()
         Dim num As Integer, i As Integer, j As Integer, m As Integer
-        Dim bytes_out(15) As Byte, b_data(15) As Byte, k As Integer, n As Integer, dev_count As Integer, ack As Int32, port As Integer, frm As Form
+        Dim bytes_out(15) As Byte, b_data(15) As Byte, n As Integer, dev_count As Integer, ack As Int32, port As Integer, frm As Form
         Scan = True
         Ardvk_Handle_Ary(0, 0) = 1
         Ardvk_Handle_Ary(0, 1) = 2
@@ -52,7 +52,6 @@ Module md_Aardvark_ADI
             ' Turns the count into the last index. With no adapter opened it is -1 and the scan
             ' loop is skipped.
             dev_count -= 1
-            k = 0
             ' Each address 1..127 gets command 9Ah and a one-byte read. A reply of 47h marks an
             ' ADP1047, and only when none answers is 48h tried for ADP1048.
             bytes_out(0) = &H9A
@@ -392,7 +391,7 @@ Module md_Aardvark_ADI
     End Function
 
     Public Function EEPROM(ByVal id As Integer, ByVal page_pointer As Integer, ByVal rw As String, ByVal end_byte As Integer, ByVal start_byte As Integer) As Boolean
-        Dim bytes_in(512) As Byte, bytes_out(15) As Byte, temp(512) As Byte, sequence(512) As Byte
+        Dim bytes_in(512) As Byte, bytes_out(15) As Byte, sequence(512) As Byte
         Dim byte_number As Integer, handle As Long, slave_addr As Integer, ack As Int32, i As Integer, j As Integer, byte_index As Integer
         Dim byte_transfer_count As Integer, transfer_sequence As Integer
 
