@@ -81,7 +81,7 @@ Public Class frm_EEPROM
     End Sub
 
 
-    Private Sub cmb_Reload_Click(sender As System.Object, e As System.EventArgs) Handles btn_Reload.Click
+    Private Sub btn_Reload_Click(sender As System.Object, e As System.EventArgs) Handles btn_Reload.Click
         Get_Data()
         Display_Data()
     End Sub
@@ -91,7 +91,7 @@ Public Class frm_EEPROM
         Display_Data()
     End Sub
 
-    Private Sub cmb_Apply_Click(sender As System.Object, e As System.EventArgs) Handles btn_Apply.Click
+    Private Sub btn_Apply_Click(sender As System.Object, e As System.EventArgs) Handles btn_Apply.Click
         Set_Val("Unlock EEPROM", Me.Name)
         EEPROM(Me.Name, cmb_Page.SelectedIndex + 180, "Re", 511, 0)
         EEPROM(Me.Name, cmb_Page.SelectedIndex + 180, "W", 511, 0)
